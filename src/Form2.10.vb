@@ -1,0 +1,455 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Public Delegate Sub SetTextCallback(ByVal text As String)
+
+    Structure VDM
+        Public MMSI As String
+        Public VesselName As String
+        Public SOG As String
+        Public COG As String
+        Public LAT As String
+        Public LON As String
+    End Structure
+
+    ''' <summary>
+    ''' Power must be recalculated before consumption, because the consumption step reads the
+    ''' Act_power and colActPower_2 cells that the power step writes.
+    ''' </summary>
+    Private Sub tbMCR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbMCR.TextChanged
+        CalculateAllRowsPower()
+        CalculateAllRowsCons()
+
+        CalculateAllRowsPower_2()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub nmMaxRPM_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nmMaxRPM.ValueChanged
+        CalculateAllRowsPower()
+        CalculateAllRowsCons()
+
+        CalculateAllRowsPower_2()
+        CalculateAllRowsCons_2()
+    End Sub
+    Public Sub CalculateAllRowsPower()
+        With dgrConsump
+            '==Power==
+            Dim cell1 As DataGridViewCell
+            ' A row whose RPM cell fails to convert skips only the failing statement and the loop
+            ' goes on, so that row keeps its old values. This includes the empty new-row at the
+            ' end.
+            On Error Resume Next
+            For i = 0 To .Rows.Count - 1
+                cell1 = .Rows(i).Cells("Power")
+                cell1.Value = CalcActPower(.Rows(i).Cells("RPM").Value, 1)
+                '-------Calculating Power2----------
+
+                Dim cell As DataGridViewCell = .Rows(i).Cells("Act_power")
+                ' In this table actual power is the uncorrected power with no slip applied, and
+                ' consumption reads it from Act_power.
+                cell.Value = cell1.Value
+            Next
+        End With
+    End Sub
+    Public Sub CalculateAllRowsPower_2()
+        Try
+            With dgrConsum_2
+                '==Power_2==
+                Dim dActPower As Decimal
+                Dim dSlip As Decimal
+                Dim dSlipCorr As Decimal
+
+                ' Without a numeric pitch the slip cannot be computed, so the second table is left
+                ' unchanged.
+                If Not IsNumeric(tbPropellerPitch.Text) Then
+                    MsgBox("Type Propeller pitch value", MsgBoxStyle.Information)
+                    Exit Sub
+                End If
+
+                Dim dMCR As Double
+                Dim dPower As Decimal
+                Dim dPowerPrc As Decimal
+                Dim dSpeed As Decimal
+                Dim dRPM As Decimal
+
+                For i = 0 To .Rows.Count - 1
+                    dSpeed = .Rows(i).Cells("colSpeed").Value
+                    dRPM = .Rows(i).Cells("colRPM").Value
+
+                    dSlip = SpeedCalc.GetSlip_1(tbPropellerPitch.Text, dRPM, dSpeed)
+                    ' The track bar holds the reference slip in tenths of a percent. With slip 5.5
+                    ' % and a value of 30 (3.0 %), the correction is (5.5 - 3.0) / 100 = 0.025.
+                    dSlipCorr = (dSlip - trbSlipRef.Value / 10) / 100
+
+                    .Rows(i).Cells("colSpeed").ToolTipText = "Slip=" & dSlip & "%"
+
+                    dPower = CalcActPower(dRPM, 1)
+
+                    .Rows(i).Cells("colPower_2").Value = CStr(dPower)
+                    dMCR = My.Settings.MCR
+                    ' This divides by the MCR setting. Any exception in the loop goes to the empty
+                    ' Catch, so the remaining rows are left unchanged and no message is shown.
+                    dPowerPrc = Math.Round(dPower / dMCR * 100, 1)
+                    .Rows(i).Cells("colPower_2").ToolTipText = "P= " & dPowerPrc & "%"
+
+                    .Rows(i).Cells("colPower_2").Value = CStr(CalcActPower(dRPM, 1))
+
+                    ' The slip correction scales the power: 10000 × (1 + 0.025) = 10250. Rounding
+                    ' is to a whole number.
+                    dActPower = Math.Round(dPower + dPower * dSlipCorr)
+                    Dim dPowerPrc_Act As Decimal = Math.Round(dActPower / dMCR * 100, 1)
+                    .Rows(i).Cells("colActPower_2").Value = CStr(dActPower)
+                    .Rows(i).Cells("colActPower_2").ToolTipText = "Slip corr.=" & dSlipCorr & vbCrLf & "P= " & dPowerPrc_Act & "%"
+
+                Next
+            End With
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Public Sub CalculateAllRowsCons()
+        ' This loop stops at Count - 2, so the new-row placeholder is skipped. There is no error
+        ' handling here, so a non-numeric cell raises an exception to the caller.
+        With dgrConsump
+            '==Cons==
+            For i = 0 To .Rows.Count - 2
+                .Rows(i).Cells("Cons_mt_Hr").Value = CalcCons(.Rows(i).Cells("FO").Value, .Rows(i).Cells("Act_power").Value)
+                .Rows(i).Cells("Total_Cons").Value = CStr(CDec(.Rows(i).Cells("Cons_mt_Hr").Value) * CDbl(.Rows(i).Cells("TimePeriod").Value))
+            Next
+        End With
+
+        ' Totals are summed only after every row's consumption has been updated.
+        SetTotal()
+    End Sub
+    Public Sub CalculateAllRowsCons_2()
+        With dgrConsum_2
+            '==Cons2==
+            On Error Resume Next
+
+            ' This loop includes the placeholder row. Resume Next stops its empty cells from
+            ' ending the loop.
+            For i = 0 To .Rows.Count - 1
+                .Rows(i).Cells("colConsHr_2").Value = CalcCons(.Rows(i).Cells("colFO_2").Value, .Rows(i).Cells("colActPower_2").Value)
+                .Rows(i).Cells("colConsPeriod_2").Value = CDec(.Rows(i).Cells("colConsHr_2").Value) * .Rows(i).Cells("colPeriod_2").Value
+            Next
+        End With
+        SetTotal_2()
+    End Sub
+
+    ''' <summary>
+    ''' Energy and SFOC inputs affect only consumption, so power is not recalculated.
+    ''' </summary>
+    Private Sub tbNetSpecEn_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbNetSpecEn_1.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbSfoc_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbSfoc_1.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbNetSpecEn_3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbNetSpecEn_3.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbSfoc_3_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSfoc_3.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbNetSpecEn_2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbNetSpecEn_2.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbSfoc_2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSfoc_2.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbNetSpecEn_4_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbNetSpecEn_4.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbSfoc_4_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSfoc_4.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbNetSpecEn_5_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbNetSpecEn_5.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    Private Sub tbSfoc_5_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSfoc_5.LostFocus
+        CalculateAllRowsCons()
+        CalculateAllRowsCons_2()
+    End Sub
+    ''' <summary>
+    ''' The slip reference is used only by the second table.
+    ''' </summary>
+    Private Sub trbSlipRef_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trbSlipRef.Scroll
+        lblSlipRef.Text = trbSlipRef.Value / 10
+        CalculateAllRowsPower_2()
+        CalculateAllRowsCons_2()
+
+    End Sub
+    Private Sub dataGridView1_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgrConsump.EditingControlShowing
+
+    End Sub
+
+    Private Sub tbSubSett_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Only TextBox and NumericUpDown controls placed directly inside a GroupBox on the tab are
+        ' reported. Other controls are ignored.
+        For Each oCtrl In tbSubSett.Controls
+            Dim sType As String = TypeName(oCtrl)
+            Select Case sType
+                Case "GroupBox"
+                    Dim oGroupCtrl As GroupBox = oCtrl
+                    For Each oGroupCtrl1 In oGroupCtrl.Controls
+                        If TypeOf oGroupCtrl1 Is TextBox Then
+                            MsgBox(oGroupCtrl1.ToString)
+                        End If
+                        If TypeOf oGroupCtrl1 Is NumericUpDown Then
+                            MsgBox(oGroupCtrl1.ToString)
+                        End If
+                    Next
+            End Select
+        Next
+
+    End Sub
+
+    Private Sub chkDraftCorr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        CalculateAllRowsPower_2()
+    End Sub
+
+    Private Sub tbDraft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        CalculateAllRowsPower_2()
+    End Sub
+
+    Function FindMyObject(ByVal myArr As Array, ByVal myObject As Object, Optional ByVal addInd As Integer = 0, Optional ByVal reverse As Boolean = False) As Integer()
+        Dim resIndex As Integer
+        Dim startIndex, endIndex As Integer
+        Dim myUpper As Integer
+        FindMyObject = {-1, -1}
+        Try
+            ' BinarySearch needs myArr to be sorted ascending. A negative result is the bitwise
+            ' complement of the index of the next larger element.
+            resIndex = Array.BinarySearch(myArr, myObject)
+            myUpper = Not resIndex
+            If resIndex < 0 Then
+                ' Before the first item in the collection. 
+                If ((Not resIndex) > myArr.GetUpperBound(0)) Then
+                    Return {-1, -1}
+                End If
+                ' A complement equal to the lower bound means the value lies below the first
+                ' element, so there is no bracketing pair.
+                If (Not resIndex) = myArr.GetLowerBound(0) Then
+                    Return {-1, -1}
+                End If
+                ' This returns the indices either side of the value. For {10, 20, 30} and 25, Not
+                ' resIndex = 2, giving {1, 2} plus addInd.
+                startIndex = (Not resIndex) - 1 + addInd
+                endIndex = (Not resIndex) + addInd
+                If reverse Then
+                    ' With upper bound 2, reversing maps start 1 to 2 and end 2 to 3.
+                    startIndex = myArr.GetUpperBound(0) - startIndex + 1
+                    endIndex = myArr.GetUpperBound(0) - endIndex + 3
+                End If
+
+                Return {startIndex, endIndex}
+            Else
+                If reverse Then
+
+                    Dim myResRev As Integer = myArr.GetUpperBound(0) - resIndex + addInd
+                    Return {myResRev, myResRev}
+                Else
+                    Return {resIndex + addInd, resIndex + addInd}
+                End If
+
+            End If
+        Catch ex As Exception
+            ' Any exception, for example elements that cannot be compared, gives the same {-1, -1}
+            ' as "not found".
+            Return {-1, -1}
+        End Try
+    End Function
+    ''' <summary>
+    ''' Linear interpolation. minX 0, maxX 10, minY 100, maxY 200 and myX 4 give 140. The endpoints
+    ''' are returned exactly.
+    ''' </summary>
+    Function GetValue(ByVal minX As Double, ByVal maxX As Double, ByVal minY As Double, ByVal maxY As Double, ByVal myX As Double) As Double
+        If myX = minX Then
+            Return minY
+        End If
+        If myX = maxX Then
+            Return maxY
+        End If
+
+        Return ((maxY - minY) * (myX - minX) / (maxX - minX) + minY)
+    End Function
+    Function GetPowerCorr(ByVal Speed As Decimal) As Decimal
+        Try
+            Return 1
+        Catch ex As Exception
+            Return 1
+        End Try
+
+    End Function
+
+    Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox3.Click
+
+    End Sub
+End Class
+
+Module mdlCalcCourceAndDist
+    ''' <summary>
+    ''' Returns {course, distance}. If any step throws, both are empty strings.
+    ''' </summary>
+    Function GetCourceAndDist(ByVal sLAT_1 As String, ByVal sLONG_1 As String, ByVal sLAT_2 As String, ByVal sLONG_2 As String, Optional ByVal myRound As Integer = 3) As String()
+        'Return(Cource, Distance)
+
+        Dim lat_1, long_1, lat_2, lon_2 As Decimal
+        Dim decCourse As Decimal
+        Dim decDistance As Decimal
+        Dim strSign As String
+        Dim decLatMean, decLatDiff, decLongDif, decDep, merid_Part_1, merid_part_2, mp_diff As Decimal
+        Dim strDecCourse As String
+
+        Dim MyRes(1) As String
+        MyRes(0) = ""
+        MyRes(1) = ""
+        Try
+            lat_1 = SpeedCalc.Convert_Point_ToDec(sLAT_1, 5)
+            long_1 = SpeedCalc.Convert_Point_ToDec(sLONG_1, 5)
+            lat_2 = SpeedCalc.Convert_Point_ToDec(sLAT_2, 5)
+            lon_2 = SpeedCalc.Convert_Point_ToDec(sLONG_2, 5)
+            decLatMean = (lat_1 + lat_2) / 2
+            decLatDiff = (lat_2 - lat_1)
+            ' The longitude difference is taken the short way across 180°. From 170 to -170 the
+            ' result is +20, not -340.
+            decLongDif = Get_LONG_Diff(long_1, lon_2)
+            decDep = Get_DEP(decLongDif, decLatMean)
+            merid_Part_1 = Get_MERID_PARTS(lat_1)
+            merid_part_2 = Get_MERID_PARTS(lat_2)
+            ' The sign of this difference does not matter, because GET_Course takes the absolute
+            ' angle and the quadrant comes from Get_Sign.
+            mp_diff = (merid_Part_1 - merid_part_2)
+
+            decCourse = GET_Course(mp_diff, decLongDif)
+            strSign = Get_Sign(decLatDiff, decLongDif, decCourse)
+            decDistance = Get_Dist(decCourse, decDep, decLatDiff)
+
+            strDecCourse = Math.Round(decCourse, 1)
+            MyRes(0) = Get_TRUE_Course(strSign, strDecCourse)
+            ' Str always uses "." as the decimal separator and adds a leading space before
+            ' non-negative values.
+            MyRes(1) = Str(Math.Round(decDistance, myRound))
+            Return MyRes
+        Catch ex As Exception
+            MyRes(0) = ""
+            MyRes(1) = ""
+            Return MyRes
+        End Try
+
+    End Function
+    ''' <summary>
+    ''' Turns a quadrant angle of 0–90° into a 360° course. SW 30 gives 210.0, and NW 30 gives
+    ''' 330.0.
+    ''' </summary>
+    Function Get_TRUE_Course(ByVal sign As String, ByVal dCourse As Decimal) As String
+        Try
+            Select Case sign
+                Case "SE"
+                    Return Format(180 - dCourse, "#00.0")
+                Case "SW"
+                    Return Format(180 + dCourse, "#00.0")
+                Case "NE"
+                    Return Format(dCourse, "#00.0")
+                Case "NW"
+                    Return Format(360 - dCourse, "#00.0")
+                Case Else
+                    ' Get_Sign returns only the four pairs handled above.
+                    Return "Err"
+            End Select
+        Catch ex As Exception
+            Return "Err"
+        End Try
+    End Function
+    Function Get_LONG_Diff(ByVal declong1 As Decimal, ByVal decLong2 As Decimal) As Decimal
+        Get_LONG_Diff = 0
+        If (Math.Abs(decLong2 - declong1) < 180) Then
+            Get_LONG_Diff = decLong2 - declong1
+        ElseIf (decLong2 - declong1 > 0) Then
+            Get_LONG_Diff = decLong2 - declong1 - 360
+        ElseIf (decLong2 - declong1 < 0) Then
+            Get_LONG_Diff = decLong2 - declong1 + 360
+        End If
+    End Function
+    Function Get_DEP(ByVal dLong_Diff As Decimal, ByVal dLat_Mean As Decimal) As Decimal
+        Try
+            Dim dDepGr As Double
+
+            ' Departure is in degrees of longitude scaled by cos of the mean latitude. For
+            ' example, 2° at 60° gives 1°.
+            dDepGr = CDbl(dLong_Diff) * Math.Cos(Math.PI * CDbl(dLat_Mean) / 180)
+
+            Return CDec(dDepGr)
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+    Function Get_MERID_PARTS(ByVal dLat As Decimal) As Decimal
+        Try
+            Dim sngLat_1, sngLat_1M As Double
+            sngLat_1 = Math.PI * CDbl(dLat) / 180
+            sngLat_1M = Math.PI * CDbl(45 + dLat / 2) / 180
+
+            ' Meridional parts for the latitude. At 0° both tan(45°) = 1 and sin 0 = 0, so the
+            ' result is 0.
+            Dim res As Double = 7915.704468 * Math.Log10(Math.Tan(sngLat_1M)) - 23.0133633 * Math.Sin(sngLat_1) - 0.051353 * Math.Sin(sngLat_1) ^ 2 - 0.000206 * Math.Sin(sngLat_1) ^ 5
+            Return CDec(res)
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+    Function GET_Course(ByVal dMerid_Part_Diff As Decimal, ByVal dLong_Diff As Decimal) As Decimal
+        Try
+            ' Equal latitudes give a zero difference. The course is then east-west, and the
+            ' division below is avoided.
+            If dMerid_Part_Diff = 0 Then
+                Return 90
+            End If
+            Dim dDepGr As Double
+            ' Degrees × 60 puts longitude in minutes, the same unit as meridional parts. The
+            ' result is 0–90°.
+            dDepGr = Math.Atan(CDbl(dLong_Diff * 60 / dMerid_Part_Diff))
+            dDepGr = Math.Abs(dDepGr * (180 / Math.PI))
+
+            Return CDec(dDepGr)
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+    Function Get_Sign(ByVal dLatDiff As Decimal, ByVal dLongDif As Decimal, ByVal dCourse As Decimal) As String
+        Dim sign1, sign2 As String
+        sign1 = "N"
+        sign2 = "E"
+
+        If dLatDiff < 0 Then sign1 = "S"
+        If dLongDif < 0 Then sign2 = "W"
+
+        Return sign1 + sign2
+    End Function
+    Function Get_Dist(ByVal dCourse As Decimal, ByVal dDep As Decimal, ByVal dLatDiff As Decimal) As Decimal
+        Try
+            Dim dDistance As Decimal
+            ' At 90° the cosine below is zero, so distance comes from departure and latitude
+            ' difference instead. Two points on the equator 1° apart give 60.
+            If dCourse = 90 Or dCourse = 270 Then
+                dDistance = Math.Sqrt(dDep ^ 2 + dLatDiff ^ 2) * 60
+
+            Else
+                ' Distance is dLat in minutes divided by cos(course). A 1° dLat at 60° gives 60 /
+                ' 0.5 = 120.
+                dDistance = Math.Abs(CDec(dLatDiff * 60) / Math.Cos(CDec(Math.PI * CDbl(dCourse) / 180)))
+            End If
+            Return dDistance
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+End Module
