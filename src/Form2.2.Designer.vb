@@ -186,6 +186,7 @@ Partial Class Form2
         Me.Speed_in_calc.Size = New System.Drawing.Size(80, 28)
         Me.Speed_in_calc.TabIndex = 123
         Me.Speed_in_calc.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.trackRPM.Maximum = 1200
         Me.Speed_in_calc.Value = New Decimal(New Integer() {150, 0, 0, 65536})
         '
         'lblSOG_ETA
@@ -243,7 +244,6 @@ Partial Class Form2
         Me.trackRPM.BackColor = System.Drawing.Color.White
         Me.trackRPM.LargeChange = 1
         Me.trackRPM.Location = New System.Drawing.Point(296, 37)
-        Me.trackRPM.Maximum = 1200
         Me.trackRPM.Name = "trackRPM"
         Me.trackRPM.Orientation = System.Windows.Forms.Orientation.Vertical
         Me.trackRPM.Size = New System.Drawing.Size(41, 125)

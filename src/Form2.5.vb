@@ -37,7 +37,7 @@ Partial Public Class Form2
 
         ' Built from whole date and time parts, so the sub-second part of the current time is
         ' dropped.
-        Dim nowDateTime As New DateTime(Year(Date.Now()), Month(Date.Now()), Day(Date.Now()), Hour(DateTime.Now()), Minute(DateTime.Now), Second(DateTime.Now()))
+        Dim nowDateTime As New DateTime(Year(Date.Now()), Month(Date.Now()), DateAndTime.Day(Date.Now()), Hour(DateTime.Now()), Minute(DateTime.Now), Second(DateTime.Now()))
         dtpDep.CustomFormat = "dd  MMM  yyyy   HH:mm"
         dtpArr.CustomFormat = "dd  MMM  yyyy   HH:mm"
         dtmDatePlusTime.CustomFormat = "dd MMM  yyyy   HH:mm:ss"
