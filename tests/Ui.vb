@@ -1,0 +1,88 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs all form work on one thread with a message loop, as the program does: the default form
+''' instances (My.Forms) belong to the thread that first asks for them.
+''' </summary>
+Module Ui
+    Private loopControl As Control
+    Private main As Speed.Form2
+
+    Private Sub StartLoop()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                loopControl = New Control()
+                                loopControl.CreateControl()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    Sub Run(ByVal work As Action)
+        If loopControl Is Nothing Then StartLoop()
+        loopControl.Invoke(work)
+    End Sub
+
+    Function Run(Of T)(ByVal work As Func(Of T)) As T
+        If loopControl Is Nothing Then StartLoop()
+        Return CType(loopControl.Invoke(work), T)
+    End Function
+
+    ''' <summary>Starts work that opens a modal dialog and returns at once.</summary>
+    Sub Post(ByVal work As Action)
+        If loopControl Is Nothing Then StartLoop()
+        loopControl.BeginInvoke(work)
+    End Sub
+
+    ''' <summary>Waits until an open form of this type is shown, and returns it.</summary>
+    Function WaitForForm(Of T As Form)() As T
+        For i As Integer = 1 To 100
+            Dim f As T = Run(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible))
+            If f IsNot Nothing Then Return f
+            Thread.Sleep(100)
+        Next
+        Throw New TimeoutException(GetType(T).Name & " was not shown")
+    End Function
+
+    ''' <summary>Calls a protected On... method of a control, which raises the event as a user does.</summary>
+    Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
+        Dim m As MethodInfo = Nothing
+        Dim t As Type = target.GetType()
+        While m Is Nothing
+            m = t.GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public, Nothing, New Type() {args.GetType()}, Nothing)
+            t = t.BaseType
+        End While
+        m.Invoke(target, New Object() {args})
+    End Sub
+
+    Sub Click(ByVal target As Control)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' The main form as the program's start creates it (MyApplication.OnCreateMainForm), shown,
+    ''' so that its Load has run. Average.xml and PowerCorr.xml are removed first, as on a new
+    ''' install.
+    ''' </summary>
+    ReadOnly Property MainForm As Speed.Form2
+        Get
+            If main Is Nothing Then
+                Run(Sub()
+                        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Average.xml"))
+                        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "PowerCorr.xml"))
+                        Dim app As New Speed.My.MyApplication()
+                        Dim base As Type = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase)
+                        base.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+                        main = CType(base.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app, Nothing), Speed.Form2)
+                        main.Show()
+                    End Sub)
+            End If
+            Return main
+        End Get
+    End Property
+End Module
