@@ -6,8 +6,6 @@ Public Class ETA_Calc
 
     Private Sub ETA_Calc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.AutoScaleDimensions = Me.Size
-
         ' This places the form in the bottom-right corner of the working area of the screen
         ' containing (0,0).
         Me.Location = New Point(System.Windows.Forms.Screen.GetWorkingArea(New Point()).Width - Me.Width, _

@@ -74,6 +74,21 @@ Partial Public Class Form2
 #End Region
 
 #Region "Sub's"
+    ''' <summary>
+    ''' A left press on the title strip starts the drag; any other button opens the about box.
+    ''' </summary>
+    Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            FormMove = True
+            ' The press point in screen coordinates; the form keeps this distance to the pointer.
+            Dim pressPoint As Point = PictureBox3.PointToScreen(e.Location)
+            mouseOffset = New Point(Me.Location.X - pressPoint.X, Me.Location.Y - pressPoint.Y)
+            Me.PictureBox3.Cursor = Cursors.SizeAll
+        Else
+            AboutBox1.ShowDialog()
+        End If
+    End Sub
+
     Private Sub PictureBox3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
         ' The form follows the cursor only while FormMove is True; MouseUp clears it.
         If Not FormMove Then Exit Sub

@@ -167,9 +167,9 @@ Partial Public Class Form2
 
         If cbWPs.Items.Count = 0 Then Exit Sub
 
-        ' DataView.Find matches against the view's sort key and returns -1 when nothing matches.
-        ' In that case tbDist keeps its old value.
-        Dim ItemIndex_Item As Integer = viewDG.Find(cbWPs.SelectedItem)                                                  ' Find Selected Item Index in tblroot  
+        ' DataView.Find matches against the view's sort key, WPsys, padded as the import writes
+        ' it, and returns -1 when nothing matches. In that case tbDist keeps its old value.
+        Dim ItemIndex_Item As Integer = viewDG.Find(CStr(cbWPs.SelectedIndex).PadLeft(3, "0"))                                                  ' Find Selected Item Index in tblroot  
         Dim tblRoot As DataTable = RouteDS.Tables("tblRoot")
         ' Subtracts the selected row's TTL DTG from row 0's total, which gives the along-route
         ' distance from the first WP to the selected one. For example, a total of 120 and a

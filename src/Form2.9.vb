@@ -247,9 +247,8 @@ Partial Public Class Form2
         End Try
     End Sub
     Private Sub TabControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl.Click
-        ' Tab index 3 is the one holding dgAverage; its colours are reapplied each time it is
-        ' opened.
-        If TabControl.SelectedIndex = 3 Then
+        ' The colours of dgAverage are reapplied each time its tab is opened.
+        If TabControl.SelectedTab Is tbAverage Then
             NewFormatDG()
             dgAverage.Focus()
         End If
