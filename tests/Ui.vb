@@ -39,16 +39,6 @@ Module Ui
         loopControl.BeginInvoke(work)
     End Sub
 
-    ''' <summary>Waits until an open form of this type is shown, and returns it.</summary>
-    Function WaitForForm(Of T As Form)() As T
-        For i As Integer = 1 To 100
-            Dim f As T = Run(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible))
-            If f IsNot Nothing Then Return f
-            Thread.Sleep(100)
-        Next
-        Throw New TimeoutException(GetType(T).Name & " was not shown")
-    End Function
-
     ''' <summary>Calls a protected On... method of a control, which raises the event as a user does.</summary>
     Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
         Dim m As MethodInfo = Nothing
@@ -83,6 +73,36 @@ Module Ui
                     End Sub)
             End If
             Return main
+        End Get
+    End Property
+End Module
+
+Module Waiting
+    ''' <summary>Waits, outside the form thread, until the condition holds on it.</summary>
+    Sub WaitUntil(ByVal condition As Func(Of Boolean), ByVal what As String)
+        For i As Integer = 1 To 100
+            If Run(condition) Then Return
+            Threading.Thread.Sleep(100)
+        Next
+        Throw New TimeoutException(what)
+    End Sub
+
+    ''' <summary>Waits until a form with this caption is shown, and returns it.</summary>
+    Function WaitForForm(ByVal caption As String) As Form
+        Dim found As Form = Nothing
+        WaitUntil(Function()
+                      found = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = caption)
+                      Return found IsNot Nothing
+                  End Function, caption & " was not shown")
+        Return found
+    End Function
+End Module
+
+Module Data
+    ''' <summary>The tests' data files, copied beside the test assembly (not its shadow copy).</summary>
+    ReadOnly Property DataFolder As String
+        Get
+            Return IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Data).Assembly.CodeBase).LocalPath), "data")
         End Get
     End Property
 End Module
