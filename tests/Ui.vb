@@ -12,6 +12,8 @@ Module Ui
     Private Sub StartLoop()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                ' Dates and numbers read the same on every machine.
+                                Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
                                 loopControl = New Control()
                                 loopControl.CreateControl()
                                 ready.Set()
