@@ -63,7 +63,7 @@ Module Ui
     ''' </summary>
     ReadOnly Property MainForm As Speed.Form2
         Get
-            If main Is Nothing Then
+            If main Is Nothing OrElse main.IsDisposed Then
                 Run(Sub()
                         IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Average.xml"))
                         IO.File.Delete(IO.Path.Combine(Application.StartupPath, "PowerCorr.xml"))
