@@ -133,6 +133,8 @@ Public Class FormRuleTests
     Public Sub AverageColumnWithNonNumericCellIsZeroAndResultRowIsLocked()
         Run(Sub()
                 f.TabControl.SelectedTab = f.tbAverage
+                ' A new Average.xml: one input row and the result row.
+                IO.File.Delete(f.FullPath)
                 f.dsAverage.Tables(0).Rows.Clear()
                 f.InitAv()
                 Dim g As DataGridView = f.dgAverage
@@ -168,6 +170,7 @@ Public Class FormRuleTests
                 f.SetTotal()
                 Assert.Equal(1, f.dgrTotalCons.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
                 Assert.Equal("Other", f.dgrTotalCons.Rows(0).Cells(0).Value)
+                f.dgrConsump.Rows.Clear()
             End Sub)
     End Sub
 End Class

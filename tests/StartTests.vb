@@ -1,7 +1,7 @@
 Public Class StartTests
     <Fact>
     Public Sub StartCreatesForm2AndItsLoadRunsThrough()
-        Dim f As Speed.Form2 = MainForm
+        Dim f As Speed.Form2 = StartAnew()
         Run(Sub()
                 Assert.True(f.Visible)
                 Assert.Equal(Speed.My.MyProject.Forms.Form2, f)

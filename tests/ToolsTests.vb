@@ -16,6 +16,8 @@ Public Class ToolsTests
                 f.TabControl.SelectedTab = f.tpSpeed_ETA
                 f.tbPropellerPitch.Text = "4.63"
                 f.TabControl.SelectedTab = f.tbConsum
+                f.dgrConsump.Rows.Clear()
+                f.dgrConsum_2.Rows.Clear()
                 f.tbSubConsum.SelectedTab = f.tbSubSett
                 f.nmMaxRPM.Value = 100
                 f.tbSfoc_1.Text = "170" : f.tbNetSpecEn_1.Text = "42.705"
@@ -23,7 +25,6 @@ Public Class ToolsTests
                 f.tbMCR.Text = "10000"
 
                 f.tbSubConsum.SelectedTab = f.tbSubMetod1
-                f.dgrConsump.Rows.Clear()
                 f.dgrConsump.Rows.Add("L.F.O.", "80", Nothing, Nothing, Nothing, "24")
                 EndEdit(f.dgrConsump, 1, 0)
                 f.dgrConsump.Rows.Add("M.G.O.", "100", Nothing, Nothing, Nothing, "12")
@@ -43,7 +44,6 @@ Public Class ToolsTests
                 f.trbSlipRef.Value = 50
                 Raise(f.trbSlipRef, "OnScroll", EventArgs.Empty)
                 Assert.Equal("5", f.lblSlipRef.Text)
-                f.dgrConsum_2.Rows.Clear()
                 f.dgrConsum_2.Rows.Add("L.F.O.", "10.8", "80", Nothing, Nothing, Nothing, "24")
                 EndEdit(f.dgrConsum_2, 2, 0)
                 row = f.dgrConsum_2.Rows(0)
@@ -84,6 +84,8 @@ Public Class ToolsTests
     Public Sub WeightedAverageInsertResultRowAndSaveReload()
         Run(Sub()
                 f.TabControl.SelectedTab = f.tbAverage
+                ' A new Average.xml: one input row and the result row.
+                IO.File.Delete(f.FullPath)
                 f.dsAverage.Tables(0).Rows.Clear()
                 f.InitAv()
                 Dim g As DataGridView = f.dgAverage

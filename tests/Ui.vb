@@ -56,6 +56,12 @@ Module Ui
         Raise(target, "OnClick", EventArgs.Empty)
     End Sub
 
+    ''' <summary>Closes the main form, if there is one, and starts the program's main form anew.</summary>
+    Function StartAnew() As Speed.Form2
+        If main IsNot Nothing Then Run(Sub() main.Close())
+        Return MainForm
+    End Function
+
     ''' <summary>
     ''' The main form as the program's start creates it (MyApplication.OnCreateMainForm), shown,
     ''' so that its Load has run. Average.xml and PowerCorr.xml are removed first, as on a new
