@@ -540,7 +540,6 @@ Partial Class Form2
         Me.picHideList.TabIndex = 115
         Me.picHideList.TabStop = False
         Me.ToolTip1.SetToolTip(Me.picHideList, "Hide Recieved Data list")
-        Me.picHideList.Visible = False
         '
         'picShowList
         '
@@ -552,7 +551,6 @@ Partial Class Form2
         Me.picShowList.TabIndex = 114
         Me.picShowList.TabStop = False
         Me.ToolTip1.SetToolTip(Me.picShowList, "Show Recieved data list")
-        Me.picShowList.Visible = False
         '
         'chkCheckSum
         '

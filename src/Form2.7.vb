@@ -95,8 +95,8 @@ Partial Public Class Form2
                                 chkCheckSum.BackColor = Color.White
 
                                 ' Only own-ship (!AIVDO) payloads are decoded here. Other
-                                ' sentences are only checksum-tested.
-                                If DataPacketArr(0) <> "!AIVDO" Then Exit Select
+                                ' ships' sentences go to the ships list.
+                                If DataPacketArr(0) <> "!AIVDO" Then VDM_Data(DataPacketArr) : Exit Select
 
                                 Dim binaryString2 As String = ""
 
@@ -105,6 +105,8 @@ Partial Public Class Form2
                                 Next
 
                                 Dim temp_mt As String = Mid(binaryString2, 1, 6)
+                                ' Fragment 2 continues the held fragment 1, which gives the type.
+                                If DataPacketArr(2) = "2" AndAlso ReciveBoat_Msg5 <> "" Then temp_mt = Mid(ReciveBoat_Msg5, 1, 6)
 
                                 ' The first 6 payload bits give the message type.
                                 Select Case Convert.ToInt32(temp_mt, 2)
@@ -170,10 +172,10 @@ Partial Public Class Form2
 
 
                     Dim SOG_Temp As String = Mid(binaryLine, 51, 10)
-                    VDM_.SOG = "sog"
+                    VDM_.SOG = Convert.ToInt32(SOG_Temp, 2) / 10
 
                     Dim COG_Temp As String = Mid(binaryLine, 117, 12)
-                    VDM_.COG = "cog"
+                    VDM_.COG = Format(Convert.ToInt32(COG_Temp, 2) / 10, "000.0°")
 
                 End If
 
@@ -181,9 +183,11 @@ Partial Public Class Form2
             Case 5
                 If DataPacket(1) = "2" AndAlso DataPacket(2) = "1" Then ' fragment 1 of 2
 
-                    If binaryLine.Length <> 288 Then Exit Sub
+                    ' The name ends at bit 232 of the first fragment.
+                    If binaryLine.Length < 232 Then Exit Sub
+                    VDM_.MMSI = Convert.ToInt32(Mid(binaryLine, 9, 30), 2)
                     Dim VesselName_Temp As String = Mid(binaryLine, 113, 120)
-                    VDM_.VesselName = "vsn"
+                    VDM_.VesselName = Get_XX_ASCII(VesselName_Temp, 120)
 
 
                 End If
@@ -195,20 +199,12 @@ Partial Public Class Form2
 
             Dim IRow As Integer = SearchInListD(dgShipsList, VDM_.MMSI)
 
-            If IRow = -1 Then
-                dgShipsList.Rows.Add()
-                dgShipsList.Item("clMMSI", dgShipsList.Rows.Count - 1).Value = VDM_.MMSI
-                dgShipsList.Item("clShipName", dgShipsList.Rows.Count - 1).Value = VDM_.VesselName
-                dgShipsList.Item("clclSOG", dgShipsList.Rows.Count - 1).Value = VDM_.SOG
-                dgShipsList.Item("clclCOG", dgShipsList.Rows.Count - 1).Value = VDM_.COG
-
-            Else
-                dgShipsList.Item("clMMSI", IRow).Value = VDM_.MMSI
-                dgShipsList.Item("clShipName", IRow).Value = VDM_.VesselName
-                dgShipsList.Item("clSOG", IRow).Value = VDM_.SOG
-                dgShipsList.Item("clCOG", IRow).Value = VDM_.COG
-
-            End If
+            ' A new ship gets its own row; a later message leaves alone what it does not carry.
+            If IRow = -1 Then IRow = dgShipsList.Rows.Add()
+            dgShipsList.Item("clMMSI", IRow).Value = VDM_.MMSI
+            If VDM_.VesselName IsNot Nothing Then dgShipsList.Item("clShipName", IRow).Value = VDM_.VesselName
+            If VDM_.SOG IsNot Nothing Then dgShipsList.Item("clSOG", IRow).Value = VDM_.SOG
+            If VDM_.COG IsNot Nothing Then dgShipsList.Item("clCOG", IRow).Value = VDM_.COG
         Catch ex As Exception
         End Try
 
@@ -338,7 +334,7 @@ Partial Public Class Form2
             lbl_UTC.Text &= Convert.ToInt32(tDate, 2)
 
             tDate = Mid(inBits, 73, 6)
-            lbl_UTC.Text &= Convert.ToInt32(tDate, 2)
+            lbl_UTC.Text &= ":" & Convert.ToInt32(tDate, 2)
 
         Catch ex As Exception
 
