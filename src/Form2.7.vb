@@ -8,7 +8,9 @@ Partial Public Class Form2
         Static DataBuff As String = "" 'Save possible partial data for later execution
         Static ReciveBoat_Msg5 As String = "" 'Save possible partial data for later execution
 
-        If Me.ListBox1.InvokeRequired Then
+        ' Asked of the form, whose handle exists: the hidden ListBox1 never gets one, and Mono
+        ' then answers False from the serial thread.
+        If Me.InvokeRequired Then
             Dim x As New SetTextCallback(AddressOf ReceivedText)
             ' Re-enters this method on the UI thread. The port is closed here, on the serial
             ' thread, once that call returns.

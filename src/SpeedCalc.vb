@@ -20,6 +20,8 @@ Module SpeedCalc
         Try
             Static LastIndex As Integer = -1
             Dim NextWPIndex As Integer = -1
+            ' Each call starts empty, so a failed one reports no figures of an earlier position.
+            res = New ResultDTG_DWP
 
             Dim dResult() As String
             Dim thisRow As DataGridViewRow

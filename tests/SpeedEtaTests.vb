@@ -97,15 +97,7 @@ Public Class SpeedEtaTests
 
     <Fact>
     Public Sub RouteImportGivesCourseDistanceAndDistanceToChosenWaypoint()
-        Run(Sub() f.TabControl.SelectedTab = f.tbRoot)
-        Post(Sub() f.btnImportFromECDIS.PerformClick())
-        Dim dialog As Form = WaitForForm("Select a Passage Plan to open.")
-        Run(Sub()
-                Dim fileName As ComboBox = dialog.Controls.OfType(Of ComboBox)().First(Function(c) Not c.Text.Contains("*"))
-                fileName.Text = IO.Path.GetFullPath(IO.Path.Combine(DataFolder, "route.csv"))
-                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-            End Sub)
-        WaitUntil(Function() f.cbWPs.Items.Count = 4, "the route was not imported")
+        ImportRoute(f)
         Run(Sub()
                 Assert.Equal("Tallinn - Helsinki", f.tbFromTo.Text)
                 Dim route As DataGridView = f.dgrRoute

@@ -107,6 +107,26 @@ Module Waiting
 End Module
 
 Module Data
+    ''' <summary>The repository's root folder (the test assembly is in tests/bin/Debug/net48).</summary>
+    ReadOnly Property RepoRoot As String
+        Get
+            Return IO.Path.GetFullPath(IO.Path.Combine(DataFolder, "..", "..", "..", "..", ".."))
+        End Get
+    End Property
+
+    ''' <summary>Imports tests/data/route.csv through Route's import button and the open-file dialog.</summary>
+    Sub ImportRoute(ByVal f As Speed.Form2)
+        Run(Sub() f.TabControl.SelectedTab = f.tbRoot)
+        Post(Sub() f.btnImportFromECDIS.PerformClick())
+        Dim dialog As Form = WaitForForm("Select a Passage Plan to open.")
+        Run(Sub()
+                Dim fileName As ComboBox = dialog.Controls.OfType(Of ComboBox)().First(Function(c) Not c.Text.Contains("*"))
+                fileName.Text = IO.Path.GetFullPath(IO.Path.Combine(DataFolder, "route.csv"))
+                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+            End Sub)
+        WaitUntil(Function() Not dialog.Visible AndAlso f.cbWPs.Items.Count = 4, "the route was not imported")
+    End Sub
+
     ''' <summary>The tests' data files, copied beside the test assembly (not its shadow copy).</summary>
     ReadOnly Property DataFolder As String
         Get
