@@ -132,12 +132,7 @@ Public Class FormRuleTests
     <Fact>
     Public Sub AverageColumnWithNonNumericCellIsZeroAndResultRowIsLocked()
         Run(Sub()
-                f.TabControl.SelectedTab = f.tbAverage
-                ' A new Average.xml: one input row and the result row.
-                IO.File.Delete(f.FullPath)
-                f.dsAverage.Tables(0).Rows.Clear()
-                f.InitAv()
-                Dim g As DataGridView = f.dgAverage
+                Dim g As DataGridView = NewAverage(f)
                 g.Rows(0).Cells(0).Value = "4"
                 g.Rows(0).Cells(1).Value = "7"
                 g.Rows(0).Cells(2).Value = "x"

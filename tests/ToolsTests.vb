@@ -83,12 +83,7 @@ Public Class ToolsTests
     <Fact>
     Public Sub WeightedAverageInsertResultRowAndSaveReload()
         Run(Sub()
-                f.TabControl.SelectedTab = f.tbAverage
-                ' A new Average.xml: one input row and the result row.
-                IO.File.Delete(f.FullPath)
-                f.dsAverage.Tables(0).Rows.Clear()
-                f.InitAv()
-                Dim g As DataGridView = f.dgAverage
+                Dim g As DataGridView = NewAverage(f)
                 g.Rows(0).Cells(0).Value = "2" : g.Rows(0).Cells(1).Value = "10"
                 EndEdit(g, 1, 0)
                 f.btnInsert.PerformClick()

@@ -114,6 +114,15 @@ Module Data
         End Get
     End Property
 
+    ''' <summary>Opens the Average tab on a new Average.xml: one input row and the result row.</summary>
+    Function NewAverage(ByVal f As Speed.Form2) As DataGridView
+        f.TabControl.SelectedTab = f.tbAverage
+        IO.File.Delete(f.FullPath)
+        f.dsAverage.Tables(0).Rows.Clear()
+        f.InitAv()
+        Return f.dgAverage
+    End Function
+
     ''' <summary>Imports tests/data/route.csv through Route's import button and the open-file dialog.</summary>
     Sub ImportRoute(ByVal f As Speed.Form2)
         Run(Sub() f.TabControl.SelectedTab = f.tbRoot)
