@@ -40,10 +40,7 @@ Public Class Device
         Next
         script.StandardInput.Flush()
         Dim total As Integer = lines.Sum(Function(l) l.Length + 2)
-        For i As Integer = 1 To 100
-            If Port.BytesToRead >= total Then Exit For
-            Threading.Thread.Sleep(50)
-        Next
+        WaitUntil(Function() Port.BytesToRead >= total, "the sentences did not reach " & PortName)
         SerialLauncher.Launcher.DataReceived(Port)
     End Sub
 

@@ -9,6 +9,14 @@ Module Ui
     Private loopControl As Control
     Private main As Speed.Form2
 
+    ''' <summary>A control of the form thread, which is started at the first call.</summary>
+    Private ReadOnly Property FormThread As Control
+        Get
+            If loopControl Is Nothing Then StartLoop()
+            Return loopControl
+        End Get
+    End Property
+
     Private Sub StartLoop()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
@@ -26,19 +34,16 @@ Module Ui
     End Sub
 
     Sub Run(ByVal work As Action)
-        If loopControl Is Nothing Then StartLoop()
-        loopControl.Invoke(work)
+        FormThread.Invoke(work)
     End Sub
 
     Function Run(Of T)(ByVal work As Func(Of T)) As T
-        If loopControl Is Nothing Then StartLoop()
-        Return CType(loopControl.Invoke(work), T)
+        Return CType(FormThread.Invoke(work), T)
     End Function
 
     ''' <summary>Starts work that opens a modal dialog and returns at once.</summary>
     Sub Post(ByVal work As Action)
-        If loopControl Is Nothing Then StartLoop()
-        loopControl.BeginInvoke(work)
+        FormThread.BeginInvoke(work)
     End Sub
 
     ''' <summary>Calls a protected On... method of a control, which raises the event as a user does.</summary>
