@@ -7,9 +7,9 @@ Public Class ETA_Calc
     Private Sub ETA_Calc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' This places the form in the bottom-right corner of the working area of the screen
-        ' containing (0,0).
-        Me.Location = New Point(System.Windows.Forms.Screen.GetWorkingArea(New Point()).Width - Me.Width, _
-            System.Windows.Forms.Screen.GetWorkingArea(New Point()).Height - Me.Height)
+        ' containing (0,0), wherever a taskbar takes its edges.
+        Me.Location = New Point(System.Windows.Forms.Screen.GetWorkingArea(New Point()).Right - Me.Width, _
+            System.Windows.Forms.Screen.GetWorkingArea(New Point()).Bottom - Me.Height)
     End Sub
 
     ''' <summary>
@@ -64,8 +64,8 @@ Public Class ETA_Calc
         Static State As Boolean = True
         Dim NewPosition As Point
 
-        NewPosition = New Point(If(State = True, 0, _
-            System.Windows.Forms.Screen.GetWorkingArea(New Point()).Width - Me.Width), Me.Location.Y)
+        NewPosition = New Point(If(State = True, System.Windows.Forms.Screen.GetWorkingArea(New Point()).Left, _
+            System.Windows.Forms.Screen.GetWorkingArea(New Point()).Right - Me.Width), Me.Location.Y)
 
         State = Not State
         Me.Location = NewPosition
@@ -78,8 +78,8 @@ Public Class ETA_Calc
         Static State As Boolean = True
         Dim NewPosition As Point
 
-        NewPosition = New Point(Me.Location.X, If(State = True, 0, _
-          System.Windows.Forms.Screen.GetWorkingArea(New Point()).Height - Me.Height))
+        NewPosition = New Point(Me.Location.X, If(State = True, System.Windows.Forms.Screen.GetWorkingArea(New Point()).Top, _
+          System.Windows.Forms.Screen.GetWorkingArea(New Point()).Bottom - Me.Height))
 
         State = Not State
         Me.Location = NewPosition

@@ -26,9 +26,8 @@ Module SpeedCalc
             Dim dResult() As String
             Dim thisRow As DataGridViewRow
 
+            res.Success = True
             If ManualSetNextWP = False Then
-                res.Success = True
-
                 NextWPIndex = GetNextWPByCoordinates(Root, LAT, LON)
                 ' The coordinate search never returns 0, so any positive index is a hit. Otherwise
                 ' the course test runs.
@@ -212,16 +211,17 @@ Module SpeedCalc
                     End Select
                 End If
             End If
-            ' At the last row the bits are previous-grows then nearest-grows, and code 2 returns
-            ' the previous row.
+            ' At the last row the bits are previous-grows then nearest-grows. Code 2 (moving away
+            ' from the previous, closing on the last) keeps the last row; code 1 (closing on the
+            ' previous, moving away from the last) returns the previous row.
             If myindex = nexP Then
                 Dim binary As Int64
                 binary = Convert.ToInt64(sa1 & sC, 2)
                 If binary <= 3 And binary >= 0 Then
                     Select Case binary
-                        Case 0, 1, 3
+                        Case 0, 2, 3
                             Return myindex
-                        Case 2
+                        Case 1
                             Return prevP
                     End Select
                 End If
@@ -289,7 +289,8 @@ Module SpeedCalc
         Try
             Course_ = (PI * Course) / 180
             DecLon = dLon + (Dist * Sin(Course_))
-            If Decimal.Compare(Abs(DecLon), 180) >= 0 Then DecLon = Abs(DecLon) - 180
+            ' Past the 180 degree meridian the longitude goes on from the other side: 180.05 E is 179.95 W.
+            If Decimal.Compare(Abs(DecLon), 180) >= 0 Then DecLon = DecLon - Sign(DecLon) * 360
             intDegLon = Abs(Truncate(DecLon))
             minutsLon = Abs(DecLon) - intDegLon
             DegreesLon = Round(minutsLon * 60, m_round)
