@@ -400,7 +400,7 @@ Module mdlCalcCourceAndDist
 
             ' Meridional parts for the latitude. At 0° both tan(45°) = 1 and sin 0 = 0, so the
             ' result is 0.
-            Dim res As Double = 7915.704468 * Math.Log10(Math.Tan(sngLat_1M)) - 23.0133633 * Math.Sin(sngLat_1) - 0.051353 * Math.Sin(sngLat_1) ^ 2 - 0.000206 * Math.Sin(sngLat_1) ^ 5
+            Dim res As Double = 7915.704468 * Math.Log10(Math.Tan(sngLat_1M)) - 23.0133633 * Math.Sin(sngLat_1) - 0.051353 * Math.Sin(sngLat_1) ^ 3 - 0.000206 * Math.Sin(sngLat_1) ^ 5
             Return CDec(res)
         Catch ex As Exception
             Return 0

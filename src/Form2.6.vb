@@ -15,12 +15,15 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub lnkNow_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkNow.LinkClicked
         DateTimeFrom_GPSAIS = True                                                                             ' check dep DateTime from ECDIS valueChaged ot from GB361 AIS data 
-        Dim timeNow As DateTime = DateTime.UtcNow
-        lblDepUTC.Text = Format(timeNow, "dd MMM  yyyy   HH:mm") & " (UTC)"
-        ' Local time is UTC plus the zone offset in hours. For example, 10:00 UTC with +3 gives
-        ' 13:00. A non-numeric zone throws.
-        dtpDep.Value = timeNow.AddHours(tbTZDep.Text)
-        DateTimeFrom_GPSAIS = False                                                                            ' check dep DateTime from ECDIS valueChaged ot from GB361 AIS data 
+        Try
+            Dim timeNow As DateTime = DateTime.UtcNow
+            lblDepUTC.Text = Format(timeNow, "dd MMM  yyyy   HH:mm") & " (UTC)"
+            ' Local time is UTC plus the zone offset in hours. For example, 10:00 UTC with +3 gives
+            ' 13:00. A non-numeric zone throws, and the flag is still cleared.
+            dtpDep.Value = timeNow.AddHours(tbTZDep.Text)
+        Finally
+            DateTimeFrom_GPSAIS = False                                                                            ' check dep DateTime from ECDIS valueChaged ot from GB361 AIS data 
+        End Try
 
     End Sub
 
@@ -179,12 +182,12 @@ Partial Public Class Form2
         tblRoot = Nothing
 
         Dim DtG_DWP As SpeedCalc.ResultDTG_DWP
-        ' From here on, any error skips to the next statement. A bad COG or position leaves the
-        ' labels at their previous values.
+        ' An empty or non-numeric COG leaves the labels at their previous values.
+        If Not IsNumeric(lblCOG.Text.TrimEnd("°"c)) Then Exit Sub
+        ' From here on, any error skips to the next statement.
         On Error Resume Next
-        ' Drops the first character of the COG text before converting it. Empty text gives a
-        ' negative length and raises an error, which is skipped.
-        Dim iCOG As Decimal = Microsoft.VisualBasic.Right(lblCOG.Text, (lblCOG.Text.Length - 1))
+        ' Drops the last character of the COG text, its unit, before converting it: "234.5°" gives 234.5.
+        Dim iCOG As Decimal = Microsoft.VisualBasic.Left(lblCOG.Text, (lblCOG.Text.Length - 1))
         DtG_DWP = Get_DtG_DWP(dgrRoute, lblLatitude.Text, lblLongitude.Text, iCOG, cbNextWP.SelectedIndex)               'calculate Distance To Go and Distance To NextWP 
         cbNextWP.SelectedIndex = DtG_DWP.NextWP_Index
         cbNextWP.ForeColor = DtG_DWP.NextWP_Color
@@ -555,9 +558,10 @@ Partial Public Class Form2
         End If
 
         sentenceCheckSum = Split(sentence, "*")
+        ' A sentence with no '*', an empty one included, has no checksum to compare.
+        If sentenceCheckSum.Length < 2 Then Return False
         ' Drops only the first character, the '$' or '!' start marker, so the XOR covers just the
-        ' data. A sentence with no '*' has no element 1 in the split, so the comparison further
-        ' down throws.
+        ' data.
         sentenceData = Microsoft.VisualBasic.Right(sentenceCheckSum(0), sentenceCheckSum(0).Length - 1)
 
         calculatedSum = 0

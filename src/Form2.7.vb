@@ -12,8 +12,8 @@ Partial Public Class Form2
         ' then answers False from the serial thread.
         If Me.InvokeRequired Then
             Dim x As New SetTextCallback(AddressOf ReceivedText)
-            ' Re-enters this method on the UI thread. The port is closed here, on the serial
-            ' thread, once that call returns.
+            ' Re-enters this method on the UI thread. A port that "Close port" closed meanwhile is
+            ' closed here too, on the serial thread, once that call returns.
             Me.Invoke(x, [text])
             If closePort = True Then SerialPort1.Close()
 
@@ -80,7 +80,7 @@ Partial Public Class Form2
                             ' Below 0.5 kn no ETA is computed, because SetDataFromGPS_AIS divides
                             ' the distance by SOG.
                             If lblDevice.Text <> "..." And Convert.ToDouble(CDec(DataPacketArr(7))) > 0.5 Then ' GPS or AIS data
-                                SetDataFromGPS_AIS(lblLatitude.Text, lblLongitude.Text, CDec(DataPacketArr(7)), lblDevice.Text, CDec(DataPacketArr(8)))
+                                SetDataFromGPS_AIS(lblLatitude.Text, lblLongitude.Text, CDec(DataPacketArr(7)), lblDevice.Text, lblCOG.Text)
                             Else
                                 lblSOG_Actual.Text = "SOG(...)"
                                 ETA_Calc.gbData.Text = "..."
@@ -464,6 +464,8 @@ Partial Public Class Form2
             Dim index As Integer
             For index = 1 To i_len Step 6
                 Dim strTemp As String = Mid(InBits, index, 6)
+                ' Bits that end short of a whole group, as a type 5 first fragment does, are no character.
+                If Len(strTemp) < 6 Then Exit For
                 Dim ASCII_Temp As Decimal = Convert.ToInt32(strTemp, 2)
                 temp &= ASCII_msg5(ASCII_Temp, 1)
             Next

@@ -28,7 +28,7 @@ Partial Public Class Form2
     ' example, 30000000 gives 50.0, shown as "50° 00.000' N", and -30000000 gives the same with "
     ' S".
     Dim DD As Double = Convert.ToDouble(System.Math.Abs(d / 600000))  ' get division to represent conversion  ****
-    DD = Math.Round(DD, 6)  ' rounding
+    DD = Math.Round(DD * 60, 3) / 60  ' rounding to 0.001 minute, so 59.9995' carries into the next degree
     Dim WD As Double  ' decimals
     Dim WI As Integer  ' integers
     Dim rezult, part1 As String
@@ -68,15 +68,17 @@ Partial Public Class Form2
     Dim s As String
     Dim d As Decimal
 
-    ' Only the low 7 bits are the magnitude. The first character is the turn direction: 0 gives
-    ' Right, 1 gives Left.
+    ' B is a two's-complement field: the first character is the turn direction (0 gives Right, 1
+    ' gives Left), and a left turn's magnitude is 128 less the low 7 bits.
     s = Microsoft.VisualBasic.Right(B, 7)
     d = Convert.ToInt64(s, 2)
 
+    ' -128 (sign bit set, low bits zero) means not available.
+    If Convert.ToInt64(B, 2) = 128 Then Return "n.a."
     If d = 0 Then Return "0°/min"
-    If d = 128 Then Return "n.a."
 
     SN = CInt(Microsoft.VisualBasic.Left(B, 1))
+    If SN = 1 Then d = 128 - d
     ' Example: magnitude 19 gives sqrt(19 / 4.733) = 2.0, so sign bit 0 shows "Right 2°/min".
     Return ud(SN) & " " & Math.Round(Math.Sqrt(Convert.ToDouble(d) / 4.733), 1) & "°/min"
   End Function
@@ -89,7 +91,8 @@ Partial Public Class Form2
   End Sub
 
   Private Sub DataReceivedHandler(sender As System.Object, e As System.IO.Ports.SerialDataReceivedEventArgs)
-    lblReciveData.BackColor = Color.Green
+    ' The serial thread leaves the label to the form's own thread.
+    Me.BeginInvoke(Sub() lblReciveData.BackColor = Color.Green)
     ReceivedText(SerialPort1.ReadExisting())
   End Sub
 
@@ -115,6 +118,7 @@ Partial Public Class Form2
 
     If closePort = False Then
       closePort = True
+      SerialPort1.Close()
       gbPortSettings.Enabled = True
       cmdOpenClosePort.Text = "Open port"
       lblOpenInfo.Text = "Serial Port is closed"
@@ -763,7 +767,9 @@ Partial Public Class Form2
               Format(passTimeSpan.Milliseconds, "000")
       ' In "hh:mm:ss.fff", characters 9 to 11 are the milliseconds, which get their own font.
       .Select(9, 3)
-      .SelectionFont = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+      ' One font serves every tick.
+      Static msFont As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+      .SelectionFont = msFont
     End With
   End Sub
 

@@ -73,9 +73,10 @@ Partial Public Class Form2
             SaveToolStripButton.PerformClick()
         Else
             dsAverage.Clear()
-            Dim s As New FileStream(FullPath, FileMode.Open)
-            dsAverage.ReadXml(CType(s, Stream), XmlReadMode.ReadSchema)
-            s.Close()
+            ' Using closes the file even when ReadXml throws.
+            Using s As New FileStream(FullPath, FileMode.Open)
+                dsAverage.ReadXml(CType(s, Stream), XmlReadMode.ReadSchema)
+            End Using
             dsAverage.AcceptChanges()
         End If
 
@@ -150,9 +151,9 @@ Partial Public Class Form2
             SumByRPM = 0.0F
             For j = 1 To .Columns.Count - 1
                 For i = 0 To .Rows.Count - 2
-                    ' One blank or non-numeric cell in a column, or a blank column 0, sets that
-                    ' column's result to 0 rather than averaging the rest.
-                    If Not IsDBNull(.Rows(i).Cells(0).Value) AndAlso Not IsDBNull(.Rows(i).Cells(j).Value) AndAlso IsNumeric(.Rows(i).Cells(j).Value) Then
+                    ' One blank or non-numeric cell in a column, or a blank or non-numeric column 0,
+                    ' sets that column's result to 0 rather than averaging the rest.
+                    If Not IsDBNull(.Rows(i).Cells(0).Value) AndAlso IsNumeric(.Rows(i).Cells(0).Value) AndAlso Not IsDBNull(.Rows(i).Cells(j).Value) AndAlso IsNumeric(.Rows(i).Cells(j).Value) Then
                         SumByRPM += CSng(.Rows(i).Cells(0).Value / Sum) * CSng(.Rows(i).Cells(j).Value)
                     Else
                         SumByRPM = 0
@@ -331,9 +332,9 @@ Partial Public Class Form2
                 End With
             Else
                 dsPowerCorr.Clear()
-                Dim s As New FileStream(FullPathCons, FileMode.Open)
-                dsPowerCorr.ReadXml(CType(s, Stream), XmlReadMode.ReadSchema)
-                s.Close()
+                Using s As New FileStream(FullPathCons, FileMode.Open)
+                    dsPowerCorr.ReadXml(CType(s, Stream), XmlReadMode.ReadSchema)
+                End Using
                 dsPowerCorr.AcceptChanges()
             End If
             ' As in InitAv, an empty table starts with two blank rows.
@@ -373,7 +374,7 @@ Partial Public Class Form2
         Try
             CalcActPower = CDec(Math.Round(CDbl(My.Settings.MCR) * (CDbl(RPM) ^ 3) / CDbl(System.Convert.ToDouble(My.Settings.MaxRPM) ^ 3) * CDbl(DraftCorr), 1))
         Catch ex As Exception
-            CalcActPower = ""
+            CalcActPower = 0
         End Try
     End Function
 
@@ -415,8 +416,8 @@ Partial Public Class Form2
                     found = False
                     FltStr = CStr(dgrConsump.Rows(i).Cells("FO").Value)
                     FTotalCons = CDec(dgrConsump.Rows(i).Cells("Total_Cons").Value)
-                    ' Fuel names of two characters or fewer are not totalled.
-                    If FltStr.Length > 2 Then
+                    ' Fuel names of two characters or fewer, or none, are not totalled.
+                    If Len(FltStr) > 2 Then
 
                         For j As Integer = 0 To dgrTotalCons.Rows.Count - 1
                             Dim R_FO_Str = CStr(.Rows(j).Cells("FO_Total").Value)
@@ -538,7 +539,7 @@ Partial Public Class Form2
                     found = False
                     FltStr = CStr(dgrConsum_2.Rows(i).Cells("colFO_2").Value)
                     FTotalCons = CDec(dgrConsum_2.Rows(i).Cells("colConsPeriod_2").Value)
-                    If FltStr.Length > 2 Then
+                    If Len(FltStr) > 2 Then
 
                         For j As Integer = 0 To dgrTotalCons_2.Rows.Count - 1
                             Dim R_FO_Str = CStr(.Rows(j).Cells("FO_Total_2").Value)
