@@ -44,16 +44,14 @@ Public Class Device
         SerialLauncher.Launcher.DataReceived(Port)
     End Sub
 
-    ''' <summary>Closes the port as the program does: the next data after "Close port" closes it.</summary>
+    ''' <summary>Closes the port as a user does.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Run(Sub()
                 Form.TabControl.SelectedTab = Form.tbpGPS
                 Form.cmdOpenClosePort.PerformClick()
             End Sub)
-        Feed("$GPTXT,01,01,02,closing*00")
         script.StandardInput.Close()
         script.WaitForExit(5000)
-        Run(Sub() Assert.False(Port.IsOpen))
     End Sub
 End Class
 
@@ -108,6 +106,18 @@ Public Class GpsTests
     End Sub
 
     <Fact>
+    Public Sub ClosePortClosesItAtOnceAndOpenPortOpensItAgain()
+        Run(Sub()
+                f.TabControl.SelectedTab = f.tbpGPS
+                f.cmdOpenClosePort.PerformClick()
+                Assert.Equal("Serial Port is closed", f.lblOpenInfo.Text)
+                Assert.False(device.Port.IsOpen)
+                f.cmdOpenClosePort.PerformClick()
+                Assert.True(device.Port.IsOpen)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WrongChecksumTurnsTheCheckBoxRed()
         device.Feed(Sample(11))
         Run(Sub() Assert.Equal(Color.Red, f.chkCheckSum.BackColor))
@@ -147,6 +157,17 @@ Public Class GpsTests
                 Assert.Equal("WP3", compact.lblWP.Text)
                 Assert.Equal("20.231", compact.lblRemainDist.Text)
                 Assert.Equal(f.lbl_Act_ETA.Text, compact.lblCalc_ETA.Text)
+                Assert.Equal("014.2°", compact.lblCOG.Text)
+                ' A waypoint picked by the user (manual mode) is a good result too.
+                Raise(f.cbNextWP, "OnSelectionChangeCommitted", EventArgs.Empty)
+                Dim manual As Speed.SpeedCalc.ResultDTG_DWP = Speed.SpeedCalc.Get_DtG_DWP(f.dgrRoute, f.lblLatitude.Text, f.lblLongitude.Text, 14.2D, 3)
+                Click(f.lblToWP)
+                Assert.True(manual.Success)
+                Assert.Equal("WP4", manual.nextWPname)
+                ' With no course known, another chosen waypoint leaves the figures as they are.
+                f.lblCOG.Text = ""
+                f.cbWPs.SelectedIndex = 2
+                Assert.Equal("20.231", f.lblRemainDist.Text)
             End Sub)
     End Sub
 End Class
@@ -166,14 +187,17 @@ Public Class GpsRuleTests
                 Assert.Equal("070° 15.000' W", f.GetLonLat(1, Bits(-42150000, 28)))
                 Assert.Equal("N.A.", f.GetLonLat(0, Bits(91 * 600000, 27)))
                 Assert.Equal("N.A.", f.GetLonLat(1, Bits(181 * 600000, 28)))
+                ' 59.9996 minutes round into the next degree.
+                Assert.Equal("01° 00.000' N", f.GetLonLat(0, Bits(599996, 27)))
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub RotDirectionAndZero()
+    Public Sub RotDirectionZeroAndNotAvailable()
         Run(Sub()
                 Assert.Equal("0°/min", f.GetROT("00000000"))
-                Assert.Equal("Left 2°/min", f.GetROT("10010011"))
+                Assert.Equal("Left 2°/min", f.GetROT(Bits(-19, 8)))
+                Assert.Equal("n.a.", f.GetROT(Bits(-128, 8)))
             End Sub)
     End Sub
 
@@ -185,6 +209,9 @@ Public Class GpsRuleTests
                 Assert.Equal("111111", f.ConvertChar("w"c))
                 ' "AB" and two spaces; a part group at the end is left out.
                 Assert.Equal("AB", f.Get_XX_ASCII("000001000010100000100000" & "0001", 28))
+                Assert.Equal("#-'", f.Get_XX_ASCII("100011101101100111", 18))
+                ' Text cut short ends at its last whole character.
+                Assert.Equal("A", f.Get_XX_ASCII("000001" & "1000", 120))
             End Sub)
     End Sub
 
@@ -194,6 +221,8 @@ Public Class GpsRuleTests
                 f.chkCheckSum.Checked = True
                 Assert.True(f.CheckSum("$AB*03"))
                 Assert.False(f.CheckSum("$AB*04"))
+                Assert.False(f.CheckSum("$AB"))
+                Assert.False(f.CheckSum(""))
                 f.chkCheckSum.Checked = False
                 Assert.True(f.CheckSum("$AB*04"))
                 f.chkCheckSum.Checked = True

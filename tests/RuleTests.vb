@@ -62,6 +62,18 @@ Public Class SpeedCalcRuleTests
         Assert.Equal(24.66667D, SpeedCalc.Convert_Point_ToDec("024° 40.000' E"))
         Assert.Equal("False", SpeedCalc.Convert_Point_ToDec("12° 30' Q"))
     End Sub
+
+    <Fact>
+    Public Sub CourseTowardTheLastWaypointKeepsIt()
+        Dim route As New DataGridView With {.AllowUserToAddRows = False}
+        route.Columns.Add("LAT", "LAT")
+        route.Columns.Add("LON", "LON")
+        route.Rows.Add("0° 00.000' N", "000° 00.000' E")
+        route.Rows.Add("0° 00.000' N", "001° 00.000' E")
+        route.Rows.Add("0° 00.000' N", "002° 00.000' E")
+        ' Nearest to the last waypoint, heading east: away from the previous one, toward the last.
+        Assert.Equal(2, SpeedCalc.GetNextWpByCource(route, "0° 00.000' N", "001° 48.000' E", 90))
+    End Sub
 End Class
 
 Public Class CourseAndDistanceRuleTests
@@ -139,6 +151,10 @@ Public Class FormRuleTests
                 f.CalcAv()
                 Assert.Equal("7", g.Rows(1).Cells(1).Value)
                 Assert.Equal("0", g.Rows(1).Cells(2).Value)
+                ' A non-numeric column 0 gives 0 as well.
+                g.Rows(0).Cells(0).Value = "x"
+                f.CalcAv()
+                Assert.Equal("0", g.Rows(1).Cells(1).Value)
                 Dim edit As New DataGridViewCellCancelEventArgs(1, 1)
                 Raise(g, "OnCellBeginEdit", edit)
                 Assert.True(edit.Cancel)
@@ -159,13 +175,23 @@ Public Class FormRuleTests
                 Assert.Equal("", f.CalcCons("U.L.S.F.O.", 10000))
                 s.SFOC_2 = "0"
                 ' Fuel names of two characters or fewer are not totalled.
+                ' So are rows with no fuel chosen yet, and the rows after them still count.
                 f.dgrConsump.Rows.Clear()
                 f.dgrConsump.Rows.Add("LF", "80", "1", "1", "1", "24", "24")
+                f.dgrConsump.Rows.Add(Nothing, "80", "1", "1", "1", "24", "24")
                 f.dgrConsump.Rows.Add("Other", "80", "1", "1", "1", "24", "12")
                 f.SetTotal()
                 Assert.Equal(1, f.dgrTotalCons.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
                 Assert.Equal("Other", f.dgrTotalCons.Rows(0).Cells(0).Value)
                 f.dgrConsump.Rows.Clear()
+                f.dgrConsum_2.Rows.Clear()
+                f.dgrConsum_2.Rows.Add()
+                Dim other As DataGridViewRow = f.dgrConsum_2.Rows(f.dgrConsum_2.Rows.Add())
+                other.Cells("colFO_2").Value = "Other"
+                other.Cells("colConsPeriod_2").Value = "12"
+                f.SetTotal_2()
+                Assert.Equal("Other", f.dgrTotalCons_2.Rows(0).Cells(0).Value)
+                f.dgrConsum_2.Rows.Clear()
             End Sub)
     End Sub
 End Class
