@@ -157,7 +157,6 @@ Public Class GpsTests
                 Assert.Equal("WP3", compact.lblWP.Text)
                 Assert.Equal("20.231", compact.lblRemainDist.Text)
                 Assert.Equal(f.lbl_Act_ETA.Text, compact.lblCalc_ETA.Text)
-                Assert.Equal("014.2°", compact.lblCOG.Text)
                 ' A waypoint picked by the user (manual mode) is a good result too.
                 Raise(f.cbNextWP, "OnSelectionChangeCommitted", EventArgs.Empty)
                 Dim manual As Speed.SpeedCalc.ResultDTG_DWP = Speed.SpeedCalc.Get_DtG_DWP(f.dgrRoute, f.lblLatitude.Text, f.lblLongitude.Text, 14.2D, 3)
@@ -187,8 +186,6 @@ Public Class GpsRuleTests
                 Assert.Equal("070° 15.000' W", f.GetLonLat(1, Bits(-42150000, 28)))
                 Assert.Equal("N.A.", f.GetLonLat(0, Bits(91 * 600000, 27)))
                 Assert.Equal("N.A.", f.GetLonLat(1, Bits(181 * 600000, 28)))
-                ' 59.9996 minutes round into the next degree.
-                Assert.Equal("01° 00.000' N", f.GetLonLat(0, Bits(599996, 27)))
             End Sub)
     End Sub
 

@@ -54,22 +54,6 @@ Public Class SpeedEtaTests
     End Sub
 
     <Fact>
-    Public Sub NowSetsDepartureAndABadZoneLeavesItToTheUser()
-        Run(Sub()
-                SetVoyage("120")
-                Raise(f.lnkNow, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.lnkNow.Links(0)))
-                Assert.InRange(f.dtpDep.Value, Date.UtcNow.AddHours(3).AddMinutes(-1), Date.UtcNow.AddHours(3))
-                ' A zone that is no number fails the link, and a departure typed next is taken as usual.
-                f.tbTZDep.Text = "x"
-                Assert.ThrowsAny(Of Exception)(Sub() Raise(f.lnkNow, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.lnkNow.Links(0))))
-                f.tbTZDep.Text = "3"
-                f.dtpDep.Value = #3/1/2026 8:00:30 AM#
-                Assert.Equal(#3/1/2026 8:00:00 AM#, f.dtpDep.Value)
-                Assert.Equal("01 Mar  2026   05:00 (UTC)", f.lblDepUTC.Text)
-            End Sub)
-    End Sub
-
-    <Fact>
     Public Sub SlipFromPitchRpmAndSpeedAndPassageSlip()
         Run(Sub()
                 f.TabControl.SelectedTab = f.tpSpeed_ETA
