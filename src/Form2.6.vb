@@ -182,12 +182,13 @@ Partial Public Class Form2
         tblRoot = Nothing
 
         Dim DtG_DWP As SpeedCalc.ResultDTG_DWP
-        ' An empty or non-numeric COG leaves the labels at their previous values.
-        If Not IsNumeric(lblCOG.Text.TrimEnd("°"c)) Then Exit Sub
+        ' The COG text without its unit: "234.5°" gives 234.5. An empty or non-numeric COG leaves
+        ' the labels at their previous values.
+        Dim sCOG As String = lblCOG.Text.TrimEnd("°"c)
+        If Not IsNumeric(sCOG) Then Exit Sub
         ' From here on, any error skips to the next statement.
         On Error Resume Next
-        ' Drops the last character of the COG text, its unit, before converting it: "234.5°" gives 234.5.
-        Dim iCOG As Decimal = Microsoft.VisualBasic.Left(lblCOG.Text, (lblCOG.Text.Length - 1))
+        Dim iCOG As Decimal = sCOG
         DtG_DWP = Get_DtG_DWP(dgrRoute, lblLatitude.Text, lblLongitude.Text, iCOG, cbNextWP.SelectedIndex)               'calculate Distance To Go and Distance To NextWP 
         cbNextWP.SelectedIndex = DtG_DWP.NextWP_Index
         cbNextWP.ForeColor = DtG_DWP.NextWP_Color
