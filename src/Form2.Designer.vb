@@ -1012,10 +1012,10 @@ Partial Class Form2
         Me.lblArrUTC.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lblArrUTC.Location = New System.Drawing.Point(14, 252)
         Me.lblArrUTC.Name = "lblArrUTC"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeSpeedEtaRouteGpsLayout()
+        InitializeConsumptionDistanceLayout()
+        InitializeAverageDateTimerSlipLayout()
+        InitializeShipsListAndDataSetsLayout()
     End Sub
 
 End Class
