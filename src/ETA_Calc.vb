@@ -16,7 +16,7 @@ Public Class ETA_Calc
     ''' Only presses on the form's own surface arrive here, not presses on its child controls. A
     ''' left press starts a drag and any other button opens the about box.
     ''' </summary>
-    Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub ETA_Calc_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
 
@@ -31,7 +31,7 @@ Public Class ETA_Calc
 
     End Sub
 
-    Private Sub PictureBox3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub ETA_Calc_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         Dim PosX, PosY As Integer
 
@@ -49,7 +49,7 @@ Public Class ETA_Calc
 
     End Sub
 
-    Private Sub PictureBox3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub ETA_Calc_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
 
         FormMove = False
         Me.Cursor = Cursors.Default

@@ -247,7 +247,7 @@ Partial Public Class Form2
 
         End Try
     End Sub
-    Private Sub TabControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl.Click
+    Private Sub TabControl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl.Click
         ' The colours of dgAverage are reapplied each time its tab is opened.
         If TabControl.SelectedTab Is tbAverage Then
             NewFormatDG()
@@ -312,7 +312,7 @@ Partial Public Class Form2
         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
     End Sub
 
-    Private Sub picShowList_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picShowList.Click
+    Private Sub picShowList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picShowList.Click
         Height += gbPassSlip.Height * 1.15
         Expand = True
     End Sub

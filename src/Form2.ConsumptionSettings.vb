@@ -187,7 +187,7 @@ Partial Public Class Form2
         CalculateAllRowsCons_2()
 
     End Sub
-    Private Sub dataGridView1_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgrConsump.EditingControlShowing
+    Private Sub dgrConsump_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgrConsump.EditingControlShowing
 
     End Sub
 

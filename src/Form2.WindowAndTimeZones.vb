@@ -106,19 +106,19 @@ Partial Public Class Form2
     ''' Clicking any of the four group boxes switches every tooltip between balloon and rectangle
     ''' style.
     ''' </summary>
-    Private Sub GroupBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbReqSpeedAndRPM.Click
+    Private Sub gbReqSpeedAndRPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbReqSpeedAndRPM.Click
         ToolTip1.IsBalloon = Not ToolTip1.IsBalloon
     End Sub
 
-    Private Sub GroupBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbCalcETA.Click
+    Private Sub gbCalcETA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbCalcETA.Click
         ToolTip1.IsBalloon = Not ToolTip1.IsBalloon
     End Sub
 
-    Private Sub GroupBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbStartPoint.Click
+    Private Sub gbStartPoint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbStartPoint.Click
         ToolTip1.IsBalloon = Not ToolTip1.IsBalloon
     End Sub
 
-    Private Sub GroupBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbEndPoint.Click
+    Private Sub gbEndPoint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gbEndPoint.Click
         ToolTip1.IsBalloon = Not ToolTip1.IsBalloon
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class Form2
         Call Set_ETA_TTG(tbDist.Text, lblDepUTC.Text, Speed_in_calc.Value, tbTZArr.Text)
     End Sub
 
-    Private Sub tbPropellerPitch_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbPropellerPitch.TextChanged
+    Private Sub tbPropellerPitch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbPropellerPitch.TextChanged
         Call ErrMessage(tbPropellerPitch, "")
         ' RPM and slip are recomputed only when pitch and required speed are both numeric.
         If IsNumeric(tbPropellerPitch.Text) And IsNumeric(lblReqSpeed.Text) Then
@@ -238,7 +238,7 @@ Partial Public Class Form2
         Call Set_ETA_TTG(tbDist.Text, lblDepUTC.Text, Speed_in_calc.Value, tbTZArr.Text)
     End Sub
 
-    Private Sub dtpArr_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpArr.ValueChanged
+    Private Sub dtpArr_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpArr.ValueChanged
         dtpArr.Value = dtpArr.Value.AddSeconds(0 - dtpArr.Value.Second)
         lblArrUTC.Text = SpeedCalc.Get_UTC_LOC(dtpArr.Value, tbTZArr.Text, "UTC") & " (UTC)"
     End Sub
