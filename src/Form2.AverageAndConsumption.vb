@@ -39,7 +39,7 @@ Partial Public Class Form2
                 .Select(9, 3)
                 RichTextBox1.SelectionFont = New Font(FontFamily.GenericSansSerif, 10.0!, FontStyle.Regular)
                 btnStartWatch.Enabled = True
-                NumItems = 1 'добавленная строка
+                NumItems = 1
             End With
         End If
     End Sub
@@ -75,7 +75,7 @@ Partial Public Class Form2
             dsAverage.Clear()
             ' Using closes the file even when ReadXml throws.
             Using s As New FileStream(FullPath, FileMode.Open)
-                dsAverage.ReadXml(CType(s, Stream), XmlReadMode.ReadSchema)
+                dsAverage.ReadXml(s, XmlReadMode.ReadSchema)
             End Using
             dsAverage.AcceptChanges()
         End If
@@ -333,7 +333,7 @@ Partial Public Class Form2
             Else
                 dsPowerCorr.Clear()
                 Using s As New FileStream(FullPathCons, FileMode.Open)
-                    dsPowerCorr.ReadXml(CType(s, Stream), XmlReadMode.ReadSchema)
+                    dsPowerCorr.ReadXml(s, XmlReadMode.ReadSchema)
                 End Using
                 dsPowerCorr.AcceptChanges()
             End If
@@ -372,7 +372,7 @@ Partial Public Class Form2
     ''' </summary>
     Public Function CalcActPower(ByVal RPM As Decimal, Optional ByVal DraftCorr As Decimal = 1) As Decimal
         Try
-            CalcActPower = CDec(Math.Round(CDbl(My.Settings.MCR) * (CDbl(RPM) ^ 3) / CDbl(System.Convert.ToDouble(My.Settings.MaxRPM) ^ 3) * CDbl(DraftCorr), 1))
+            CalcActPower = CDec(Math.Round(CDbl(My.Settings.MCR) * (CDbl(RPM) ^ 3) / System.Convert.ToDouble(My.Settings.MaxRPM) ^ 3 * CDbl(DraftCorr), 1))
         Catch ex As Exception
             CalcActPower = 0
         End Try
@@ -424,7 +424,7 @@ Partial Public Class Form2
                             If R_FO_Str = FltStr Then
                                 .Rows(j).Cells("TotalCons").Value = CStr(CDec(.Rows(j).Cells("TotalCons").Value) + FTotalCons)
                                 found = True
-                                If found Then Exit For
+                                Exit For
                             End If
                         Next
                         If Not found Then
@@ -500,21 +500,21 @@ Partial Public Class Form2
             Dim SlipCorr As Decimal = CDec((CDbl(Slip) - (trbSlipRef.Value / 10)) / 100)
             rowT.Cells("colSpeed").ToolTipText = "Slip=" & CStr(Slip) & "%"
             Dim ActPower As Decimal
-            Dim PeaACtPower As Decimal
+            Dim slipCorrPower As Decimal
             ' Columns 0 to 2 recompute both power cells; later edits keep colActPower_2 as it is
             ' and only redo consumption.
             If Cind <= 2 Then
                 ActPower = CalcActPower(RPM)
                 rowT.Cells("colPower_2").Value = CStr(ActPower)
-                Dim MSR As Double = CDbl(My.Settings.MCR)
-                Dim PowerPerc As Decimal = CDec(Math.Round(CDbl(ActPower) / MSR * 100, 1))
+                Dim MCR As Double = CDbl(My.Settings.MCR)
+                Dim PowerPerc As Decimal = CDec(Math.Round(CDbl(ActPower) / MCR * 100, 1))
                 rowT.Cells("colPower_2").ToolTipText = "P= " & CStr(PowerPerc) & "%"
                 ' Power is raised by the slip correction and rounded to whole units, e.g. 5120 *
                 ' 1.035 = 5299.2 gives 5299; Decimal midpoints round to even.
-                PeaACtPower = CDec(Math.Round(ActPower + (ActPower * SlipCorr)))
-                Dim PerCt As Decimal = CDec(Math.Round(CDbl(PeaACtPower) / MSR * 100, 1))
-                rowT.Cells("colActPower_2").Value = CStr(PeaACtPower)
-                rowT.Cells("colActPower_2").ToolTipText = "Slip corr.=" & CStr(Math.Round(SlipCorr, 5)) & vbCrLf & "P= " & CStr(PerCt) & "%"
+                slipCorrPower = CDec(Math.Round(ActPower + (ActPower * SlipCorr)))
+                Dim slipCorrPowerPerc As Decimal = CDec(Math.Round(CDbl(slipCorrPower) / MCR * 100, 1))
+                rowT.Cells("colActPower_2").Value = CStr(slipCorrPower)
+                rowT.Cells("colActPower_2").ToolTipText = "Slip corr.=" & CStr(Math.Round(SlipCorr, 5)) & vbCrLf & "P= " & CStr(slipCorrPowerPerc) & "%"
             End If
             rowT.Cells("colConsHr_2").Value = CalcCons(CStr(rowT.Cells("colFO_2").Value), CDbl(rowT.Cells("colActPower_2").Value))
             rowT.Cells("colConsPeriod_2").Value = CStr(CDec(rowT.Cells("colConsHr_2").Value) * Time)
@@ -546,7 +546,7 @@ Partial Public Class Form2
                             If R_FO_Str = FltStr Then
                                 .Rows(j).Cells("TotalCons_2").Value = CStr(CDec(.Rows(j).Cells("TotalCons_2").Value) + FTotalCons)
                                 found = True
-                                If found Then Exit For
+                                Exit For
                             End If
                         Next
                         If Not found Then

@@ -91,8 +91,6 @@ Partial Public Class Form2
                     dPowerPrc = Math.Round(dPower / dMCR * 100, 1)
                     .Rows(i).Cells("colPower_2").ToolTipText = "P= " & dPowerPrc & "%"
 
-                    .Rows(i).Cells("colPower_2").Value = CStr(CalcActPower(dRPM, 1))
-
                     ' The slip correction scales the power: 10000 × (1 + 0.025) = 10250. Rounding
                     ' is to a whole number.
                     dActPower = Math.Round(dPower + dPower * dSlipCorr)

@@ -6,7 +6,7 @@ Partial Public Class Form2
         ' Chunks arrive in arbitrary pieces, so text is held here across calls until the buffer
         ' ends with CRLF. Complete lines also wait if the chunk ends mid-line.
         Static DataBuff As String = "" 'Save possible partial data for later execution
-        Static ReciveBoat_Msg5 As String = "" 'Save possible partial data for later execution
+        Static msg5Fragment1 As String = "" 'Save possible partial data for later execution
 
         ' Asked of the form, whose handle exists: the hidden ListBox1 never gets one, and Mono
         ' then answers False from the serial thread.
@@ -79,7 +79,7 @@ Partial Public Class Form2
 
                             ' Below 0.5 kn no ETA is computed, because SetDataFromGPS_AIS divides
                             ' the distance by SOG.
-                            If lblDevice.Text <> "..." And Convert.ToDouble(CDec(DataPacketArr(7))) > 0.5 Then ' GPS or AIS data
+                            If lblDevice.Text <> "..." And CDec(DataPacketArr(7)) > 0.5 Then ' GPS or AIS data
                                 SetDataFromGPS_AIS(lblLatitude.Text, lblLongitude.Text, CDec(DataPacketArr(7)), lblDevice.Text, lblCOG.Text)
                             Else
                                 lblSOG_Actual.Text = "SOG(...)"
@@ -100,43 +100,43 @@ Partial Public Class Form2
                                 ' ships' sentences go to the ships list.
                                 If DataPacketArr(0) <> "!AIVDO" Then VDM_Data(DataPacketArr) : Exit Select
 
-                                Dim binaryString2 As String = ""
+                                Dim payloadBits As String = ""
 
                                 For Each c In DataPacketArr(5)
-                                    binaryString2 &= ConvertChar(c)
+                                    payloadBits &= ConvertChar(c)
                                 Next
 
-                                Dim temp_mt As String = Mid(binaryString2, 1, 6)
+                                Dim msgTypeBits As String = Mid(payloadBits, 1, 6)
                                 ' Fragment 2 continues the held fragment 1, which gives the type.
-                                If DataPacketArr(2) = "2" AndAlso ReciveBoat_Msg5 <> "" Then temp_mt = Mid(ReciveBoat_Msg5, 1, 6)
+                                If DataPacketArr(2) = "2" AndAlso msg5Fragment1 <> "" Then msgTypeBits = Mid(msg5Fragment1, 1, 6)
 
                                 ' The first 6 payload bits give the message type.
-                                Select Case Convert.ToInt32(temp_mt, 2)
+                                Select Case Convert.ToInt32(msgTypeBits, 2)
                                     Case 1, 2, 3 ' Message type
                                         If DataPacketArr(1) = "1" AndAlso DataPacketArr(2) = "1" Then ' fragment 1 of 1 - This program NOT accept twoo PACKETs messages 
-                                            Msg_123(binaryString2)
+                                            Msg_123(payloadBits)
                                         End If
 
                                     Case 4 ' Message type
-                                        Msg_4(binaryString2)
+                                        Msg_4(payloadBits)
 
                                     Case 5 ' Message type
                                         ' Type 5 spans two fragments. Fragment 1 is kept and shown
                                         ' at once, so fields lying in fragment 2 may stay blank
                                         ' until it arrives.
                                         If DataPacketArr(1) = "2" AndAlso DataPacketArr(2) = "1" Then ' fragment 1 of 2
-                                            ReciveBoat_Msg5 = binaryString2
-                                            Msg_5_1(binaryString2)
+                                            msg5Fragment1 = payloadBits
+                                            Msg_5_1(payloadBits)
                                         End If
 
                                         If DataPacketArr(1) = "2" AndAlso DataPacketArr(2) = "2" Then ' fragment 2 of 2
                                             ' Fragment 2 is used only after fragment 1 was seen.
                                             ' The buffer is then cleared so the next pair starts
                                             ' fresh.
-                                            If ReciveBoat_Msg5 <> "" Then
-                                                ReciveBoat_Msg5 = ReciveBoat_Msg5 & binaryString2
-                                                Msg_5_1(ReciveBoat_Msg5)
-                                                ReciveBoat_Msg5 = ""
+                                            If msg5Fragment1 <> "" Then
+                                                msg5Fragment1 = msg5Fragment1 & payloadBits
+                                                Msg_5_1(msg5Fragment1)
+                                                msg5Fragment1 = ""
                                             End If
                                         End If
 
@@ -160,9 +160,9 @@ Partial Public Class Form2
             binaryLine &= ConvertChar(c)
         Next
 
-        Dim VDM_ As New VDM
-        Dim strTemp As String = Mid(binaryLine, 1, 6)
-        Select Case Convert.ToInt32(strTemp, 2)
+        Dim ship As New VDM
+        Dim msgTypeBits As String = Mid(binaryLine, 1, 6)
+        Select Case Convert.ToInt32(msgTypeBits, 2)
 
             Case 1, 2, 3
                 If DataPacket(1) = "1" AndAlso DataPacket(2) = "1" Then ' fragment 1 of 1
@@ -170,14 +170,14 @@ Partial Public Class Form2
                     If binaryLine.Length <> 168 Then Exit Sub
 
                     Dim MMSI_Temp As String = Mid(binaryLine, 9, 30)
-                    VDM_.MMSI = Convert.ToInt32(MMSI_Temp, 2)
+                    ship.MMSI = Convert.ToInt32(MMSI_Temp, 2)
 
 
                     Dim SOG_Temp As String = Mid(binaryLine, 51, 10)
-                    VDM_.SOG = Convert.ToInt32(SOG_Temp, 2) / 10
+                    ship.SOG = Convert.ToInt32(SOG_Temp, 2) / 10
 
                     Dim COG_Temp As String = Mid(binaryLine, 117, 12)
-                    VDM_.COG = Format(Convert.ToInt32(COG_Temp, 2) / 10, "000.0°")
+                    ship.COG = Format(Convert.ToInt32(COG_Temp, 2) / 10, "000.0°")
 
                 End If
 
@@ -187,9 +187,9 @@ Partial Public Class Form2
 
                     ' The name ends at bit 232 of the first fragment.
                     If binaryLine.Length < 232 Then Exit Sub
-                    VDM_.MMSI = Convert.ToInt32(Mid(binaryLine, 9, 30), 2)
+                    ship.MMSI = Convert.ToInt32(Mid(binaryLine, 9, 30), 2)
                     Dim VesselName_Temp As String = Mid(binaryLine, 113, 120)
-                    VDM_.VesselName = Get_XX_ASCII(VesselName_Temp, 120)
+                    ship.VesselName = Get_XX_ASCII(VesselName_Temp, 120)
 
 
                 End If
@@ -197,16 +197,16 @@ Partial Public Class Form2
         End Select
 
         Try
-            If IsNothing(VDM_.MMSI) Then Exit Sub
+            If IsNothing(ship.MMSI) Then Exit Sub
 
-            Dim IRow As Integer = SearchInListD(dgShipsList, VDM_.MMSI)
+            Dim IRow As Integer = SearchInListD(dgShipsList, ship.MMSI)
 
             ' A new ship gets its own row; a later message leaves alone what it does not carry.
             If IRow = -1 Then IRow = dgShipsList.Rows.Add()
-            dgShipsList.Item("clMMSI", IRow).Value = VDM_.MMSI
-            If VDM_.VesselName IsNot Nothing Then dgShipsList.Item("clShipName", IRow).Value = VDM_.VesselName
-            If VDM_.SOG IsNot Nothing Then dgShipsList.Item("clSOG", IRow).Value = VDM_.SOG
-            If VDM_.COG IsNot Nothing Then dgShipsList.Item("clCOG", IRow).Value = VDM_.COG
+            dgShipsList.Item("clMMSI", IRow).Value = ship.MMSI
+            If ship.VesselName IsNot Nothing Then dgShipsList.Item("clShipName", IRow).Value = ship.VesselName
+            If ship.SOG IsNot Nothing Then dgShipsList.Item("clSOG", IRow).Value = ship.SOG
+            If ship.COG IsNot Nothing Then dgShipsList.Item("clCOG", IRow).Value = ship.COG
         Catch ex As Exception
         End Try
 
@@ -297,7 +297,7 @@ Partial Public Class Form2
 
 
         Try
-            If lblDevice.Text <> "..." And Convert.ToDouble(CDec(SOG_Decim)) > 0.5 Then ' GPS or AIS data
+            If lblDevice.Text <> "..." And CDec(SOG_Decim) > 0.5 Then ' GPS or AIS data
 
                 DateTimeFrom_GPSAIS = True
                 SetDataFromGPS_AIS(lblLatitude.Text, lblLongitude.Text, CDec(SOG_Decim), lblDevice.Text, lblCOG.Text)

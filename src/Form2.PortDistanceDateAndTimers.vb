@@ -1,10 +1,5 @@
 Imports System.Math
-Imports System.Data.OleDb
 Imports System.IO.Ports
-
-Imports System.Resources
-
-Imports System.Drawing.Printing
 
 Partial Public Class Form2
   Inherits System.Windows.Forms.Form
@@ -31,7 +26,7 @@ Partial Public Class Form2
     DD = Math.Round(DD * 60, 3) / 60  ' rounding to 0.001 minute, so 59.9995' carries into the next degree
     Dim WD As Double  ' decimals
     Dim WI As Integer  ' integers
-    Dim rezult, part1 As String
+    Dim part1 As String
     Dim D1 As String
     Dim C(,) As String
 
@@ -48,7 +43,7 @@ Partial Public Class Form2
     Else : D1 = Format(WI, "00")
     End If
 
-    WD = Math.Abs(CType(DD - WI, Double))
+    WD = Math.Abs(DD - WI)
     WD = Math.Round(WD * 60, 3) ' rounding
     part1 = D1 + "° " + Format(WD, "00.000") + "'"  'degree and minutes
     ReDim C(1, 1)
@@ -57,8 +52,7 @@ Partial Public Class Form2
 
     ' Sign bit L picks the hemisphere: 0 gives N or E, 1 gives S or W. Abs has already made the
     ' magnitude positive.
-    rezult = part1 & C(T, L)
-    GetLonLat = rezult
+    GetLonLat = part1 & C(T, L)
 
   End Function
 
@@ -129,9 +123,9 @@ Partial Public Class Form2
 
       Try
 
-        myPort = SerialPort.GetPortNames
+        portNames = SerialPort.GetPortNames
         ' A port that is no longer listed is refused before any setting is applied.
-        If Array.IndexOf(myPort, cbPortNames.Text) = -1 Then
+        If Array.IndexOf(portNames, cbPortNames.Text) = -1 Then
           MsgBox("This port is inactive.") : Exit Sub
         End If
 
@@ -170,8 +164,8 @@ Partial Public Class Form2
 
     ' The list is rebuilt on each press so that newly plugged ports show up.
     cbPortNames.Items.Clear()
-    myPort = SerialPort.GetPortNames
-    cbPortNames.Items.AddRange(myPort)
+    portNames = SerialPort.GetPortNames
+    cbPortNames.Items.AddRange(portNames)
     If cbPortNames.Items.Count >= 1 Then
       ' Setting SelectedIndex from -1 to 0 raises SelectedIndexChanged, which calls DefaultData.
       gbPortSettings.Enabled = True : cbPortNames.SelectedIndex = 0

@@ -50,8 +50,7 @@ Partial Public Class Form2
     Private Sub lblReqSpeed_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblReqSpeed.TextChanged
 
         If IsNumeric(lblReqSpeed.Text) Then
-            Dim GetRPM_Back As New SpeedCalc.Result_RPM
-            GetRPM_Back = GetRPM(CDec(lblReqSpeed.Text), nmSlip.Value, tbPropellerPitch.Text)
+            Dim GetRPM_Back As SpeedCalc.Result_RPM = GetRPM(CDec(lblReqSpeed.Text), nmSlip.Value, tbPropellerPitch.Text)
             lblReqRPM.Text = Format(GetRPM_Back.iRPM, "00.0")
             lblReqRPM.BackColor = GetRPM_Back.cColor
         End If
@@ -109,8 +108,7 @@ Partial Public Class Form2
     Private Sub Speed_in_calc_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Speed_in_calc.ValueChanged
         Set_ETA_TTG(tbDist.Text, lblDepUTC.Text, Speed_in_calc.Value, tbTZArr.Text)                           ' ETA calculation for user recomended speed
         If RPM_Scroll = True Then Exit Sub                                                                    ' exit if RPM was initiated by user 
-        Dim GetRPM_Back As New SpeedCalc.Result_RPM
-        GetRPM_Back = GetRPM(Speed_in_calc.Value, nmSlip.Value, tbPropellerPitch.Text)                        ' atomatically change Target RPM 
+        Dim GetRPM_Back As SpeedCalc.Result_RPM = GetRPM(Speed_in_calc.Value, nmSlip.Value, tbPropellerPitch.Text)                        ' atomatically change Target RPM 
         ' TrackBar values are RPM x 10, so 82.5 rpm is 825. Assigning a value outside the track
         ' bar's Minimum..Maximum throws.
         trackRPM.Value = Convert.ToInt32(GetRPM_Back.iRPMx10)                                                 ' and move pointer of TrackBar
@@ -147,10 +145,10 @@ Partial Public Class Form2
         ' before RPM_Scroll is cleared, so a speed set from it is overwritten on the next lines.
         trackRPM.Value = (lblReqRPM.Text * 10)
         RPM_Scroll = False
-        ' The speed is capped at 50, because a NumericUpDown throws when it is given a value above
-        ' its Maximum.
-        If CDec(lblReqSpeed.Text) > 50 Then
-            Speed_in_calc.Value = 50
+        ' The speed is capped at the box's Maximum (50), because a NumericUpDown throws when it is
+        ' given a value above its Maximum.
+        If CDec(lblReqSpeed.Text) > Speed_in_calc.Maximum Then
+            Speed_in_calc.Value = Speed_in_calc.Maximum
         Else
             Speed_in_calc.Value = lblReqSpeed.Text
         End If
@@ -340,55 +338,55 @@ Partial Public Class Form2
             Dim CSVfilename As String = OpenFile("Passage plan (*.csv)|*.csv|All files (*.*)|*.*", "Select a Passage Plan to open.", "")
             If CSVfilename <> "" Then
                 ' Open CSV file
-                Dim zzT As String = ""
+                Dim planText As String = ""
                 Dim objReader As StreamReader = System.IO.File.OpenText(CSVfilename)
                 Try
-                    zzT = objReader.ReadToEnd
+                    planText = objReader.ReadToEnd
                 Finally
                     If Not objReader Is Nothing Then objReader.Dispose()
                 End Try
-                rtbECDIS_Plan.Text = zzT
+                rtbECDIS_Plan.Text = planText
 
-                Dim Arryzz0() As String = Split(zzT, vbNewLine)                                                    ' file bend to array , every EOL
-                Dim ArryzzWPs0 As String = ""
-                For i0 As Integer = 4 To UBound(Arryzz0) - 1                                                       ' array bend test to String, beginning from 5t EOL
-                    If i0 <> UBound(Arryzz0) - 1 Then                                                              ' recover EOL in text
-                        ArryzzWPs0 = ArryzzWPs0 & Arryzz0(i0) & vbNewLine
+                Dim planLines() As String = Split(planText, vbNewLine)                                                    ' file bend to array , every EOL
+                Dim waypointText As String = ""
+                For i0 As Integer = 4 To UBound(planLines) - 1                                                       ' array bend test to String, beginning from 5t EOL
+                    If i0 <> UBound(planLines) - 1 Then                                                              ' recover EOL in text
+                        waypointText = waypointText & planLines(i0) & vbNewLine
                     Else
-                        ArryzzWPs0 = ArryzzWPs0 & Arryzz0(i0)
+                        waypointText = waypointText & planLines(i0)
                     End If
                 Next i0
 
-                Dim aryRoute() As String = Split(ArryzzWPs0, vbNewLine)                                             ' Arrayzz array format for WPsystem recognise routes and distances
+                Dim aryRoute() As String = Split(waypointText, vbNewLine)                                             ' waypoint lines, for WPsystem recognise routes and distances
                 RouteDS.Clear()
                 ' Clone copies the table schema only, with no rows, so each import starts from an
                 ' empty tblRoot. RouteDS must already exist for the Clear above.
                 RouteDS = DataSet1.Clone()                                                                          ' Download tblRoot table in RouteDS.tables(tblRoot)
-                Dim ArryzzHead() As String = Split(Arryzz0(2), ",")
-                tbFromTo.Text = Microsoft.VisualBasic.Right(ArryzzHead(0), Len(ArryzzHead(0)) - 3)                  ' in tbFromTo.Text get value from ArryzzHead position(0), without its first 3 symbols
+                Dim headerFields() As String = Split(planLines(2), ",")
+                tbFromTo.Text = Microsoft.VisualBasic.Right(headerFields(0), Len(headerFields(0)) - 3)                  ' in tbFromTo.Text get value from headerFields position(0), without its first 3 symbols
                 cbWPs.Items.Clear()                                                                                 ' clear cbWPs combobox
                 cbNextWP.Items.Clear()
-                For i As Integer = 0 To UBound(aryRoute)                                                           ' loop from WP=1 till end of ArrayzzWPs array (waypoints)
+                For i As Integer = 0 To UBound(aryRoute)                                                           ' loop from WP=1 till end of aryRoute (waypoints)
                     ' Each row needs at least 11 fields: the name, then latitude as degrees,
                     ' minutes and hemisphere, then longitude the same way, and field 10 as the leg
                     ' distance. A shorter row throws, and the outer Catch reports it while keeping
                     ' the rows added so far.
-                    Dim ArrayzzParam() As String = Split(aryRoute(i), ",")                                         ' variable parameters array from Arrayzz (1 row for every WP) in String.Array format
+                    Dim wpFields() As String = Split(aryRoute(i), ",")                                         ' variable parameters array from the waypoint lines (1 row for every WP) in String.Array format
                     Dim tblRoot As DataTable = RouteDS.Tables("tblRoot")                                            ' create datatable tblRoot as copy of DataSource.tables("tblRoot")
 
                     tblRoot.Rows.Add()                                                                              ' add rows to datatable
-                    tblRoot.Rows(i)("Way Point") = ArrayzzParam(0)                                                  ' add value to column "Way Point"
-                    cbWPs.Items.Add(ArrayzzParam(0))                                                                ' add value to Items from cbWPs ComboBox 
-                    cbNextWP.Items.Add(ArrayzzParam(0))
-                    tblRoot.Rows(i)("LAT") = ArrayzzParam(1) & "° " & ArrayzzParam(2) & "' " & ArrayzzParam(3)      ' add value to column "LAT"
-                    tblRoot.Rows(i)("LON") = ArrayzzParam(4) & "° " & ArrayzzParam(5) & "' " & ArrayzzParam(6)      ' add value to column "LON"
+                    tblRoot.Rows(i)("Way Point") = wpFields(0)                                                  ' add value to column "Way Point"
+                    cbWPs.Items.Add(wpFields(0))                                                                ' add value to Items from cbWPs ComboBox 
+                    cbNextWP.Items.Add(wpFields(0))
+                    tblRoot.Rows(i)("LAT") = wpFields(1) & "° " & wpFields(2) & "' " & wpFields(3)      ' add value to column "LAT"
+                    tblRoot.Rows(i)("LON") = wpFields(4) & "° " & wpFields(5) & "' " & wpFields(6)      ' add value to column "LON"
 
                     tblRoot.Rows(i)("decLAT") = Convert_Point_ToDec(tblRoot.Rows(i)("LAT"), 5)                      ' convert string format LAT in decimal format 
                     tblRoot.Rows(i)("decLON") = Convert_Point_ToDec(tblRoot.Rows(i)("LON"), 5)                      ' convert string format LON in decimal format 
                     ' Field 10 of row i is the leg that arrives at WP i, so it is stored on the
                     ' previous row as its distance to the next WP.
                     If i > 0 Then
-                        tblRoot.Rows(i - 1)(6) = Format(CDbl(ArrayzzParam(10)), "0.0")
+                        tblRoot.Rows(i - 1)(6) = Format(CDbl(wpFields(10)), "0.0")
                     End If
                     ' Zero-padded so that the text sort matches route order up to 999 waypoints.
                     ' "010" sorts after "009", but an unpadded "10" would sort before "9".
@@ -484,9 +482,9 @@ Partial Public Class Form2
         ' called.
         SerialPort1 = New SerialPort
         cbPortNames.Items.Clear()
-        myPort = System.IO.Ports.SerialPort.GetPortNames
+        portNames = System.IO.Ports.SerialPort.GetPortNames
 
-        cbPortNames.Items.AddRange(myPort)
+        cbPortNames.Items.AddRange(portNames)
         ' With no COM ports present, the settings group is disabled.
         If cbPortNames.Items.Count < 1 Then
             gbPortSettings.Enabled = False

@@ -138,12 +138,11 @@ Partial Public Class Form2
         Call ErrMessage(tbPropellerPitch, "")
         ' RPM and slip are recomputed only when pitch and required speed are both numeric.
         If IsNumeric(tbPropellerPitch.Text) And IsNumeric(lblReqSpeed.Text) Then
-            Dim RPM_Res As SpeedCalc.Result_RPM = Nothing
-            RPM_Res = SpeedCalc.GetRPM(lblReqSpeed.Text, nmSlip.Value, tbPropellerPitch.Text)
+            Dim RPM_Res As SpeedCalc.Result_RPM = SpeedCalc.GetRPM(lblReqSpeed.Text, nmSlip.Value, tbPropellerPitch.Text)
             lblReqRPM.Text = RPM_Res.iRPM
             lblReqRPM.BackColor = RPM_Res.cColor
             ' Slip comes from pitch, tbRPM and tbSpeed and is shown to one decimal.
-            lblCalcSlip.Text = Format((SpeedCalc.GetSlip_1(tbPropellerPitch.Text, tbRPM.Text, tbSpeed.Text)), "0.0")
+            lblCalcSlip.Text = Format(SpeedCalc.GetSlip_1(tbPropellerPitch.Text, tbRPM.Text, tbSpeed.Text), "0.0")
             CalcSlipEngDist()
         End If
     End Sub
@@ -210,7 +209,6 @@ Partial Public Class Form2
 
     Private Sub tbTZArr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTZArr.TextChanged
         Dim str As String = tbTZArr.Text
-        tbTZArr.Text = str
         If Not IsNumeric(str) OrElse Not (CDbl(str) >= -12 And CDbl(str) <= 14) Then
             ErrorProvider1.SetError(tbTZArr, "Time zone value must be from " & "'-12' to '14'")
         Else

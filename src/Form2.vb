@@ -151,7 +151,7 @@ Partial Public Class Form2
     ''' A variable of type Array accepts an array of any element type, and its elements come back as
     ''' Object. They need GetValue or a cast before they can be used as strings.
     ''' </summary>
-    Private myPort As Array
+    Private portNames As Array
 
     ''' <summary>
     ''' Shared makes this one value for every Form2 instance. Opening a second form would overwrite
