@@ -66,11 +66,6 @@ Module SpeedCalc
 
             res.nextWPname = thisRow.Cells.Item("Way Point").Value
 
-            Dim n(1) As String
-            n(0) = ""
-            n(1) = ""
-            dResult = n
-
             dResult = GetCourceAndDist(LAT, LON, thisRow.Cells.Item("LAT").Value, thisRow.Cells.Item("Lon").Value, 3)
 
             res.DWP = dResult(1)
@@ -143,9 +138,9 @@ Module SpeedCalc
         Dim myindex As Integer
         Try
             Dim T_lonDec, T_latDec As Decimal
-            Dim T_B_, T_A_, T_C_, T_B1_, T_C2_, T_A2_ As Double
+            Dim distPrevAhead, distNextNow, distNearNow, distPrevNow, distNearAhead, distNextAhead As Double
             Dim myLat, myLon, nextLat, nextLon, prevLat, prevLon As String
-            Dim sB, sC, sa1 As String
+            Dim nextGrows, nearGrows, prevGrows As String
 
             myindex = GetNearWP(Root, LAT, LON)
 
@@ -168,11 +163,11 @@ Module SpeedCalc
             Dim dResult() As String = {"", ""}
 
             dResult = GetCourceAndDist(LAT, LON, myLat, myLon, 5)
-            T_C_ = dResult(1)
+            distNearNow = dResult(1)
             dResult = GetCourceAndDist(LAT, LON, prevLat, prevLon, 5)
-            T_B1_ = dResult(1)
+            distPrevNow = dResult(1)
             dResult = GetCourceAndDist(LAT, LON, nextLat, nextLon, 5)
-            T_A_ = dResult(1)
+            distNextNow = dResult(1)
 
             T_latDec = Convert_Point_ToDec(LAT, 7)
             T_lonDec = Convert_Point_ToDec(LON, 7)
@@ -181,27 +176,27 @@ Module SpeedCalc
             ' this small change still shows.
             Dim c = GetCoordinatesByCourse(T_latDec, T_lonDec, actCourse, 0.1, 9)
             dResult = GetCourceAndDist(c(0), c(1), prevLat, prevLon, 5)
-            T_B_ = dResult(1)
+            distPrevAhead = dResult(1)
             dResult = GetCourceAndDist(c(0), c(1), myLat, myLon, 5)
-            T_C2_ = dResult(1)
+            distNearAhead = dResult(1)
             dResult = GetCourceAndDist(c(0), c(1), nextLat, nextLon, 5)
-            T_A2_ = dResult(1)
+            distNextAhead = dResult(1)
 
             ' Each flag compares the distance from the projected point with the distance from the
             ' current position. This tells whether that waypoint is being approached on the
             ' present course.
-            sa1 = "0"
-            If T_B_ - T_B1_ > 0 Then sa1 = "1"
-            sC = "0"
-            If T_C2_ - T_C_ > 0 Then sC = "1"
-            sB = "0"
-            If T_A2_ - T_A_ > 0 Then sB = "1"
+            prevGrows = "0"
+            If distPrevAhead - distPrevNow > 0 Then prevGrows = "1"
+            nearGrows = "0"
+            If distNearAhead - distNearNow > 0 Then nearGrows = "1"
+            nextGrows = "0"
+            If distNextAhead - distNextNow > 0 Then nextGrows = "1"
             ' At the first row the previous point equals the nearest one, so only two bits are
             ' read: nearest-grows then next-grows. Code 2 (moving away from the nearest, closing
             ' on the next) picks the next row.
             If prevP = myindex Then
                 Dim binary As Int64
-                binary = Convert.ToInt64(sC & sB, 2)
+                binary = Convert.ToInt64(nearGrows & nextGrows, 2)
                 If binary <= 3 And binary >= 0 Then
                     Select Case binary
                         Case 0, 1, 3
@@ -216,7 +211,7 @@ Module SpeedCalc
             ' previous, moving away from the last) returns the previous row.
             If myindex = nexP Then
                 Dim binary As Int64
-                binary = Convert.ToInt64(sa1 & sC, 2)
+                binary = Convert.ToInt64(prevGrows & nearGrows, 2)
                 If binary <= 3 And binary >= 0 Then
                     Select Case binary
                         Case 0, 2, 3
@@ -230,7 +225,7 @@ Module SpeedCalc
             ' Bit order is previous, nearest, next, where 1 means that distance grows after the
             ' step along the course. For example, "110" = 6 selects the next row.
             Dim bin As Int64
-            bin = Convert.ToInt64(sa1 & sC & sB, 2)
+            bin = Convert.ToInt64(prevGrows & nearGrows & nextGrows, 2)
             If bin <= 7 And bin >= 0 Then
                 Select Case bin
                     Case 0, 1, 4, 5
@@ -280,8 +275,8 @@ Module SpeedCalc
     ''' example, 12.5 becomes "12° 30' N".
     ''' </summary>
     Public Function GetCoordinatesByCourse(ByVal dLat As Decimal, ByVal dLon As Decimal, ByVal Course As Decimal, Optional ByVal Dist As Decimal = 0.005, Optional ByVal m_round As Integer = 9) As String()
-        Dim Degrees, Minuts As Decimal
-        Dim DegreesLon, minutsLon As Decimal
+        Dim minutes, fraction As Decimal
+        Dim minutesLon, fractionLon As Decimal
         Dim Course_, DecLon, DecLat As Decimal
         Dim sLon, sLat As String
         Dim intDeg, intDegLon As Integer
@@ -292,9 +287,9 @@ Module SpeedCalc
             ' Past the 180 degree meridian the longitude goes on from the other side: 180.05 E is 179.95 W.
             If Decimal.Compare(Abs(DecLon), 180) >= 0 Then DecLon = DecLon - Sign(DecLon) * 360
             intDegLon = Abs(Truncate(DecLon))
-            minutsLon = Abs(DecLon) - intDegLon
-            DegreesLon = Round(minutsLon * 60, m_round)
-            sLon = CStr(intDegLon) & "° " & CStr(DegreesLon) & "'"
+            fractionLon = Abs(DecLon) - intDegLon
+            minutesLon = Round(fractionLon * 60, m_round)
+            sLon = CStr(intDegLon) & "° " & CStr(minutesLon) & "'"
             If Decimal.Compare(DecLon, 0) >= 0 Then
                 sLon = sLon & " E"
             Else
@@ -303,9 +298,9 @@ Module SpeedCalc
 
             DecLat = dLat + (Dist * Cos(Course_))
             intDeg = Abs(Truncate(DecLat))
-            Minuts = Abs(DecLat) - intDeg
-            Degrees = Round(Minuts * 60, m_round)
-            sLat = CStr(intDeg) & "° " & CStr(Degrees) & "'"
+            fraction = Abs(DecLat) - intDeg
+            minutes = Round(fraction * 60, m_round)
+            sLat = CStr(intDeg) & "° " & CStr(minutes) & "'"
             If Decimal.Compare(DecLat, 0) >= 0 Then
                 sLat = sLat & " N"
             Else
@@ -361,15 +356,12 @@ Module SpeedCalc
         Try
             If sDateTime <> "" Then
                 sDateTime = Left(sDateTime, Len(sDateTime) - 5)
-                Dim _dateTime As DateTime = System.DateTime.Parse(sDateTime)
-                Return _dateTime
+                Return System.DateTime.Parse(sDateTime)
             Else
-                Dim _dateTime As DateTime = #1/1/2000 1:00:00 AM#
-                Return _dateTime
+                Return #1/1/2000 1:00:00 AM#
             End If
         Catch ex As FormatException
-            Dim _dateTime As DateTime = #1/1/2000 1:00:00 AM#
-            Return _dateTime
+            Return #1/1/2000 1:00:00 AM#
         End Try
 
     End Function
@@ -517,8 +509,8 @@ Module SpeedCalc
             Dim dSlip_x As Decimal = 1 - dSlip / 100
 
             Dim speed As Decimal = dRPM * (dSlip_x * n * 60)
-            ' Results above the form's speed maximum are replaced by 50.
-            If Decimal.Compare(speed, Form2.Speed_in_calc.Maximum) > 0 Then speed = 50
+            ' Results above the form's speed maximum are replaced by that maximum.
+            If Decimal.Compare(speed, Form2.Speed_in_calc.Maximum) > 0 Then speed = Form2.Speed_in_calc.Maximum
 
             Return Math.Round(speed, Round)
         Catch ex As Exception
@@ -564,7 +556,7 @@ Module SpeedCalc
         Try
             Dim pitch_ As Double = Pitch / 1852
             ' A slip above 100% gives a negative factor, which is made positive.
-            Dim Slip_ As Double = CDec(1 - slip / 100)
+            Dim Slip_ As Double = 1 - slip / 100
             If Slip_ < 0 Then
                 Slip_ = Slip_ * -1
             End If

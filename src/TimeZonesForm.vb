@@ -1,8 +1,8 @@
 Public Class TimeZonesForm
-    Dim Choose As String = ""
+    Dim chosenZone As String = ""
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
         ' Still empty if no row was ever selected.
-        myZone = Choose
+        myZone = chosenZone
         Me.Close()
     End Sub
 
@@ -10,7 +10,7 @@ Public Class TimeZonesForm
 Private Sub ListView1_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles ListView1.ItemSelectionChanged
 
             ' Third column holds the decimal offset text added by SetZoneList.
-            Choose = e.Item.SubItems(2).Text
+            chosenZone = e.Item.SubItems(2).Text
 
     End Sub
 

@@ -7,14 +7,14 @@ Sub SetZoneList()
             ' BaseUtcOffset leaves out daylight saving, so summer offsets are not shown.
             Dim tspan As TimeSpan = curTimeZone.BaseUtcOffset
             Dim outstring As String = (String.Format("{0} hours, {1} minutes", tspan.Hours, tspan.Minutes))
-            Dim Z = TimeZonesForm.ListView1
-            Z.Items.Add(curTimeZone.DisplayName)
-            Z.Items(Z.Items.Count - 1).ToolTipText = curTimeZone.StandardName
-            Z.Items(Z.Items.Count - 1).SubItems.Add(outstring)
+            Dim zoneList = TimeZonesForm.ListView1
+            zoneList.Items.Add(curTimeZone.DisplayName)
+            zoneList.Items(zoneList.Items.Count - 1).ToolTipText = curTimeZone.StandardName
+            zoneList.Items(zoneList.Items.Count - 1).SubItems.Add(outstring)
             ' Decimal hours, e.g. 345 minutes / 60 = 5.75; zones west of UTC give negative hours
             ' and minutes.
-            Dim dbl As Decimal = CDec(CStr(Math.Round(tspan.TotalMinutes / 60, 2)))
-            Z.Items(Z.Items.Count - 1).SubItems.Add(CStr(dbl))
+            Dim offsetHours As Decimal = CDec(Math.Round(tspan.TotalMinutes / 60, 2))
+            zoneList.Items(zoneList.Items.Count - 1).SubItems.Add(CStr(offsetHours))
 
 
         Next
